@@ -48,15 +48,15 @@ Partial Friend Class Form1
             MainLogo = "default.gif"
         End If
         If bFileExists(My.Application.Info.DirectoryPath & "\providers\" & MainLogo) Then
-            Image1.Image = Image.FromFile(My.Application.Info.DirectoryPath & "\providers\" & MainLogo)
+            Image1.Image = ImageFromFile(My.Application.Info.DirectoryPath & "\providers\" & MainLogo)
         End If
         wtypelbl.Text = WirelessType()
         If bFileExists(My.Application.Info.DirectoryPath & "\providers\" & WirelessType() & ".gif") Then
-            Image2.Image = Image.FromFile(My.Application.Info.DirectoryPath & "\providers\" & WirelessType() & ".gif")
+            Image2.Image = ImageFromFile(My.Application.Info.DirectoryPath & "\providers\" & WirelessType() & ".gif")
         End If
         ' No wireless type was detected, so the generic wifi.gif icon is used in its place.
         If wtypelbl.Text = "" Then
-            Image2.Image = Image.FromFile(My.Application.Info.DirectoryPath & "\providers\" & "wifi.gif")
+            Image2.Image = ImageFromFile(My.Application.Info.DirectoryPath & "\providers\" & "wifi.gif")
         End If
 
 
@@ -131,13 +131,13 @@ Partial Friend Class Form1
         PingChart.ChartAreas.Item(0).BackColor = Color1
         ' Remove any designer-added series so only the pings series is drawn.
         PingChart.Series.Clear()
-        With pings
+        With s
             .Name = "pings"
             .IsVisibleInLegend = False
             .ChartType = DataVisualization.Charting.SeriesChartType.Line
 
         End With
-        PingChart.Series.Add(pings)
+        PingChart.Series.Add(s)
 
         OffBannerRotation()
 

@@ -84,14 +84,14 @@ Partial Class Form1
                     End If
 
                     ' Logo order is provider name, then the location prefix, then default.gif.
-                    ' Image.FromFile throws if default.gif is absent.
+                    ' ImageFromFile throws if default.gif is absent.
                     If bFileExists(My.Application.Info.DirectoryPath & "\providers\" & CompName & ".gif") Then
-                        Image1.Image = Image.FromFile(My.Application.Info.DirectoryPath & "\providers\" & CompName & ".gif")
+                        Image1.Image = ImageFromFile(My.Application.Info.DirectoryPath & "\providers\" & CompName & ".gif")
                     Else
                         If bFileExists(My.Application.Info.DirectoryPath & "\providers\" & keepg & ".gif") Then
-                            Image1.Image = Image.FromFile(My.Application.Info.DirectoryPath & "\providers\" & keepg & ".gif")
+                            Image1.Image = ImageFromFile(My.Application.Info.DirectoryPath & "\providers\" & keepg & ".gif")
                         Else
-                            Image1.Image = Image.FromFile(My.Application.Info.DirectoryPath & "\providers\default.gif")
+                            Image1.Image = ImageFromFile(My.Application.Info.DirectoryPath & "\providers\default.gif")
                         End If
                     End If
 
@@ -173,12 +173,12 @@ Partial Class Form1
                     End If
 
                     If bFileExists(My.Application.Info.DirectoryPath & "\providers\" & CompName & ".gif") Then
-                        Image1.Image = Image.FromFile(My.Application.Info.DirectoryPath & "\providers\" & CompName & ".gif")
+                        Image1.Image = ImageFromFile(My.Application.Info.DirectoryPath & "\providers\" & CompName & ".gif")
                     Else
                         If bFileExists(My.Application.Info.DirectoryPath & "\providers\" & keepg & ".gif") Then
-                            Image1.Image = Image.FromFile(My.Application.Info.DirectoryPath & "\providers\" & keepg & ".gif")
+                            Image1.Image = ImageFromFile(My.Application.Info.DirectoryPath & "\providers\" & keepg & ".gif")
                         Else
-                            Image1.Image = Image.FromFile(My.Application.Info.DirectoryPath & "\providers\default.gif")
+                            Image1.Image = ImageFromFile(My.Application.Info.DirectoryPath & "\providers\default.gif")
                         End If
                     End If
                     cityState = s.Split(New String() {", "}, StringSplitOptions.None)
@@ -296,14 +296,14 @@ Partial Class Form1
 
         'set provider graphic
         If bFileExists(My.Application.Info.DirectoryPath & "\providers\" & CompName & ".gif") Then
-            Image1.Image = Image.FromFile(My.Application.Info.DirectoryPath & "\providers\" & CompName & ".gif")
+            Image1.Image = ImageFromFile(My.Application.Info.DirectoryPath & "\providers\" & CompName & ".gif")
         Else
-            Image1.Image = Image.FromFile(My.Application.Info.DirectoryPath & "\providers\default.gif")
+            Image1.Image = ImageFromFile(My.Application.Info.DirectoryPath & "\providers\default.gif")
         End If
         ' A single space marks that no location could be resolved.
         Citylbl.Text = " " 'cannot resolve
 namchng:
-        If CompName = "3G" Then Image1.Image = Image.FromFile(My.Application.Info.DirectoryPath & "\providers\Generic-3G.gif")
+        If CompName = "3G" Then Image1.Image = ImageFromFile(My.Application.Info.DirectoryPath & "\providers\Generic-3G.gif")
     End Sub
 
     Private Sub tmrAutoping_Tick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles tmrAutoping.Tick
@@ -326,10 +326,10 @@ namchng:
         ' The connection-type icon is named after WirelessType(), and wifi.gif is used when
         ' the type is empty.
         If bFileExists(My.Application.Info.DirectoryPath & "\providers\" & WirelessType() & ".gif") Then
-            Image2.Image = Image.FromFile(My.Application.Info.DirectoryPath & "\providers\" & WirelessType() & ".gif")
+            Image2.Image = ImageFromFile(My.Application.Info.DirectoryPath & "\providers\" & WirelessType() & ".gif")
         End If
         If wtypelbl.Text = "" Then
-            Image2.Image = Image.FromFile(My.Application.Info.DirectoryPath & "\providers\wifi.gif")
+            Image2.Image = ImageFromFile(My.Application.Info.DirectoryPath & "\providers\wifi.gif")
         End If
         'end 5.8.8
 
@@ -369,6 +369,101 @@ namchng:
 
         Label10.Visible = True
         tmrAutoping.Enabled = True
+    End Sub
+
+    ''' <summary>
+    ''' The automatic status: pings the gateway and an Internet host, keeps the gateway's time in
+    ''' the chart history and shows green, yellow or red in the status and the tray.
+    ''' </summary>
+    Private Sub SendAutoPings()
+        Dim echo As Pinger2012PInvoke.UnsafeNative.Structures.Icmp_Echo_Reply = Pinger2012PInvoke.UnsafeNative.Structures.Icmp_Echo_Reply.CreateInstance
+        Dim inetAddress As String = GetIPFromHostName("www.google.com")
+        Dim gwStatus, gwTime, inetStatus As Integer
+        If Not SocketsInitialize() Then Exit Sub
+        gwStatus = PingS(Tadresa.Text, PingCmdSize, echo)
+        gwTime = IIf(gwStatus = 0, echo.Roundtriptime, 0)
+        inetStatus = PingS(inetAddress, PingCmdSize, echo)
+        SocketsCleanup()
+
+        ' The hourly history moves one row toward 0; the day history moves once an hour.
+        For i As Integer = 1 To 100
+            For c As Integer = 0 To 3
+                HourlyChart(i - 1, c) = HourlyChart(i, c)
+            Next c
+        Next i
+        HourlyChart(100, 0) = CStr(gwTime)
+        HourlyChart(100, 1) = DateTime.Now.ToString("yyyy-MM-dd HH:mm:ss")
+        HourlyChart(100, 2) = Tadresa.Text
+        HourlyChart(100, 3) = MainPublicIp
+        If Mid(HourlyChart(99, 1), 1, 13) <> Mid(HourlyChart(100, 1), 1, 13) Then
+            For i As Integer = 1 To 100
+                DayChart(i - 1) = DayChart(i)
+            Next i
+        End If
+        DayChart(100) = CStr(gwTime)
+        If teststart.Visible Then
+            If grTimeFrame.Text = "1h" Then UpdateHourChart() Else UpdateDayChart()
+        End If
+
+        Dim statusText As String
+        If inetStatus = 0 Then
+            stat.BackColor = System.Drawing.Color.Lime
+            tray.Icon = System.Drawing.Icon.FromHandle(New Bitmap(greenicon.Image).GetHicon())
+            statusText = IIf(LangSetup = "Spanish", "Conectado a Internet.", "Connected to the Internet.")
+            InitialRed = 0
+        ElseIf gwStatus = 0 Then
+            stat.BackColor = System.Drawing.Color.Yellow
+            tray.Icon = System.Drawing.Icon.FromHandle(New Bitmap(yellowicon.Image).GetHicon())
+            statusText = IIf(LangSetup = "Spanish", "Conectado a la red, sin Internet. Entre o use Prueba && Arreglo.", "Connected to the network, but not to the Internet. Sign in, or use Test && Fix.")
+        Else
+            stat.BackColor = System.Drawing.Color.Red
+            tray.Icon = System.Drawing.Icon.FromHandle(New Bitmap(redicon.Image).GetHicon())
+            statusText = IIf(LangSetup = "Spanish", "Sin conexión. Use Prueba & Arreglo.", "No connection. Use Test & Fix.")
+            InitialRed = 1
+        End If
+        wrdstat.Text = IIf(gwStatus = 0, gwTime & " ms", "")
+        nstatus.Text = IIf(LangSetup = "Spanish", "  Estado actual:", "  Current status:") + Environment.NewLine + Environment.NewLine + Environment.NewLine + Environment.NewLine + statusText
+    End Sub
+
+    ''' <summary>The initial test that nstatus announces, once, after the window settles.</summary>
+    Private Sub firstupd_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles firstupd.Tick
+        Static done As Boolean
+        firstupd.Enabled = False
+        If done Then Exit Sub
+        done = True
+        If GetSetting("TornedexLinkTest", "Settings", "NewNetwork", "") <> "local" Then TestNewNetwork()
+        ResolveNetwork()
+        DisplaySSID()
+        SendAutoPings()
+    End Sub
+
+    ''' <summary>Fetches the two banners that bannertmr shows in turn.</summary>
+    Private Sub OffBannerRotation()
+        WC1.DownloadFileAsync(New Uri(offbannerlink & "banner1.gif"), My.Application.Info.DirectoryPath & "\banner1.gif")
+        WC2.DownloadFileAsync(New Uri(offbannerlink & "banner2.gif"), My.Application.Info.DirectoryPath & "\banner2.gif")
+        bannertmr.Enabled = True
+    End Sub
+
+    Private Sub WC1_DownloadProgressChanged(ByVal sender As Object, ByVal e As System.Net.DownloadProgressChangedEventArgs) Handles WC1.DownloadProgressChanged
+        If e.ProgressPercentage >= 100 Then offbanner1.Tag = My.Application.Info.DirectoryPath & "\banner1.gif"
+    End Sub
+
+    Private Sub WC2_DownloadProgressChanged(ByVal sender As Object, ByVal e As System.Net.DownloadProgressChangedEventArgs) Handles WC2.DownloadProgressChanged
+        If e.ProgressPercentage >= 100 Then offbanner2.Tag = My.Application.Info.DirectoryPath & "\banner2.gif"
+    End Sub
+
+    Private Sub bannertmr_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bannertmr.Tick
+        Dim nextBanner As PictureBox = IIf(offbanner.Tag Is offbanner1, offbanner2, offbanner1)
+        If nextBanner.Tag IsNot Nothing Then
+            nextBanner.Image = ImageFromFile(nextBanner.Tag)
+            nextBanner.Tag = Nothing
+        End If
+        offbanner.Image = nextBanner.Image
+        offbanner.Tag = nextBanner
+    End Sub
+
+    Private Sub offbanner_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles offbanner.Click
+        Pinger2012PInvoke.SafeNative.shell32.ShellExecute(Me.Handle.ToInt32, "open", offbannerlink, Nothing, Nothing, 1)
     End Sub
 
 End Class

@@ -1,7 +1,6 @@
 Option Strict Off
 Option Explicit On
 Imports Pinger2012PInvoke.SafeNative
-Imports Pinger2012PInvoke.UnsafeNative
 Imports Pinger2012PInvoke.UnsafeNative.Structures
 Imports System.Runtime.InteropServices
 Partial Friend Class Form1
@@ -28,7 +27,7 @@ Partial Friend Class Form1
         Formtest.DefInstance.Picture1.Visible = True
 		RestoreFromTray()
 		Formtest.DefInstance.tmrtest.Enabled = True
-        Formtest.ShowDialog()
+        Formtest.DefInstance.ShowDialog()
 	End Sub
 	
 	Private Sub tstnowm_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles tstnowm.Click
@@ -469,6 +468,33 @@ Partial Friend Class Form1
     Private Sub PingTestToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles PingTestToolStripMenuItem.Click
         'open advanced ping options menu
         awmmnu_Click(awmmnu, New System.EventArgs())
+    End Sub
+
+    ''' <summary>Puts the program's icon in the tray; the tray menu holds the File items.</summary>
+    Private Sub JumpToTray()
+        tray.Icon = Me.Icon
+        tray.Text = Me.Text
+        tray.Visible = True
+    End Sub
+
+    Private Sub MinimizeToTray()
+        Me.Hide()
+        InTray = True
+        tray.Visible = True
+    End Sub
+
+    Private Sub RestoreFromTray()
+        Me.Show()
+        Me.WindowState = FormWindowState.Normal
+        InTray = False
+        user32.SetForegroundWindow(Me.Handle.ToInt32)
+    End Sub
+
+    ''' <summary>Advanced ping: the Test &amp; Fix dialog with its checklist panel off the ping controls.</summary>
+    Private Sub awmmnu_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles awmmnu.Click, awmtmnu.Click, aimLbl.Click
+        Formtest.DefInstance.Picture1.Visible = False
+        RestoreFromTray()
+        Formtest.DefInstance.ShowDialog()
     End Sub
 
 End Class

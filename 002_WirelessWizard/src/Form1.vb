@@ -44,7 +44,6 @@ Partial Friend Class Form1
 	''' Starts False for each form instance.
 	''' </summary>
 	Dim InTray As Boolean
-	Dim ProvDefault As String
     ''' <summary>
     ''' Starts at zero for each form instance, because it is not Shared.
     ''' </summary>

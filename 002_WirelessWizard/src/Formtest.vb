@@ -93,4 +93,35 @@ Partial Friend Class Formtest
     Private StopTime As Date
 
     Private isInitializingComponent As Boolean
+
+
+    Public Sub InitializeoptStartStop()
+        Me.optStartStop(1) = _optStartStop_1
+        Me.optStartStop(0) = _optStartStop_0
+    End Sub
+
+    Public Sub InitializeText3()
+        Me.Text3(5) = _Text3_5
+        Me.Text3(4) = _Text3_4
+        Me.Text3(3) = _Text3_3
+        Me.Text3(2) = _Text3_2
+        Me.Text3(1) = _Text3_1
+        Me.Text3(0) = _Text3_0
+    End Sub
+
+    Public Sub InitializeLabel1()
+        Me.Label1(7) = _Label1_7
+        Me.Label1(6) = _Label1_6
+        Me.Label1(5) = _Label1_5
+        Me.Label1(4) = _Label1_4
+        Me.Label1(3) = _Label1_3
+        Me.Label1(2) = _Label1_2
+        Me.Label1(1) = _Label1_1
+        Me.Label1(0) = _Label1_0
+    End Sub
+
+    ''' <summary>The short sound of each answered ping, by which a wireless antenna is aimed.</summary>
+    Public Shared Sub MakeABeep()
+        Pinger2012PInvoke.SafeNative.winmm.apisndPlaySound("SystemDefault", 1)
+    End Sub
 End Class

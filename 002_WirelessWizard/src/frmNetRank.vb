@@ -368,7 +368,7 @@ Friend Class frmNetRank
 
             ' Timestamp without zero padding. It is sent with the results and reused by
             ' Label9_Click for the comparison page.
-            Text4.Text = System.DateTime.Now.Year & "-" & System.DateTime.Now.Month & "-" & Day(System.DateTime.Now) & " " & Hour(System.DateTime.Now) & ":" & System.DateTime.Now.Minute & ":" & System.DateTime.Now.Second
+            Text4.Text = System.DateTime.Now.Year & "-" & System.DateTime.Now.Month & "-" & DateAndTime.Day(System.DateTime.Now) & " " & Hour(System.DateTime.Now) & ":" & System.DateTime.Now.Minute & ":" & System.DateTime.Now.Second
 
             ' Val reads leading digits, so "1234kbps" gives 1234 and "Not tested" gives 0. Upload
             ' is always sent as 0.

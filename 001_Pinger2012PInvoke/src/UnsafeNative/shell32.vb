@@ -1,16 +1,27 @@
 Imports System.Runtime.InteropServices
 Imports System.Security
+Imports Pinger2012PInvoke.UnsafeNative.Structures
 
 Namespace UnsafeNative
 <SuppressUnmanagedCodeSecurity()> _
 Public Module shell32
     ''' <summary>
-    ''' Cbsize must be set to the structure size before the call.
+    ''' pnid is passed by reference so the shell reads the structure in place; returns False when
+    ''' the shell rejects the message.
     ''' </summary>
-    Public Declare Function Shell_NotifyIcon Lib "shell32" (ByVal dwMessage As Integer, ByRef pnid As Notifyicondata) As Boolean
+    <DllImport("shell32", EntryPoint:="Shell_NotifyIconA", SetLastError:=True, CharSet:=CharSet.Ansi, ExactSpelling:=True, CallingConvention:=CallingConvention.StdCall)>
+    Public Function Shell_NotifyIcon(ByVal dwMessage As Integer, ByRef pnid As Notifyicondata) As Boolean
+    End Function
     ''' <summary>
-    ''' Results above 32 mean success.
+    ''' Success is a return value greater than 32; smaller values are error codes.
     ''' </summary>
-    Declare Function ShellExecute Lib "shell32.dll" Alias "ShellExecuteA" (ByVal hwnd As Integer, ByRef lpOperation As String, ByRef lpFile As String, ByRef lpParameters As String, ByRef lpDirectory As String, ByVal nShowCmd As Integer) As Integer
+    <DllImport("shell32.dll", EntryPoint:="ShellExecuteA", SetLastError:=True, CharSet:=CharSet.Ansi, ExactSpelling:=True, CallingConvention:=CallingConvention.StdCall)>
+    Public Function ShellExecute(ByVal hwnd As Integer,
+                                 <MarshalAs(UnmanagedType.VBByRefStr)> ByRef lpOperation As String,
+                                 <MarshalAs(UnmanagedType.VBByRefStr)> ByRef lpFile As String,
+                                 <MarshalAs(UnmanagedType.VBByRefStr)> ByRef lpParameters As String,
+                                 <MarshalAs(UnmanagedType.VBByRefStr)> ByRef lpDirectory As String,
+                                 ByVal nShowCmd As Integer) As Integer
+    End Function
 End Module
 End Namespace

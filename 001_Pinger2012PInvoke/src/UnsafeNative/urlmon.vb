@@ -5,8 +5,12 @@ Namespace UnsafeNative
 <SuppressUnmanagedCodeSecurity()> _
 Public Module urlmon
     ''' <summary>
-    ''' Returns zero on success. The &amp; suffix marks Long values and $ marks Strings.
+    ''' Returns 0 on success, else an HRESULT; dwReserved must be 0, and lpfnCB 0 means no progress
+    ''' callback.
     ''' </summary>
-    Public Declare Function URLDownloadToFile& Lib "urlmon" Alias "URLDownloadToFileA" (ByVal pCaller&, ByVal szURL$, ByVal szFileName$, ByVal dwReserved&, ByVal lpfnCB&)
+    <DllImport("urlmon", EntryPoint:="URLDownloadToFileA", SetLastError:=True, CharSet:=CharSet.Ansi, ExactSpelling:=True, CallingConvention:=CallingConvention.StdCall)>
+    Public Function URLDownloadToFile(ByVal pCaller As Integer, <MarshalAs(UnmanagedType.VBByRefStr)> ByRef szURL As String, <MarshalAs(UnmanagedType.VBByRefStr)> ByRef szFileName As String, ByVal dwReserved As Integer, ByVal lpfnCB As Integer) As Integer
+    End Function
+
 End Module
 End Namespace

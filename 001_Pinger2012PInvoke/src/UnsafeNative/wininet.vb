@@ -5,8 +5,10 @@ Namespace UnsafeNative
 <SuppressUnmanagedCodeSecurity()> _
 Public Module wininet
     ''' <summary>
-    ''' Returns nonzero when the cached entry for the URL was removed.
+    ''' Returns zero on failure, including when no cache entry exists for the URL.
     ''' </summary>
-    Declare Function DeleteUrlCacheEntry Lib "wininet" Alias "DeleteUrlCacheEntryA" (ByVal lpszUrlName As String) As Integer
+    <DllImport("Wininet.dll", EntryPoint:="DeleteUrlCacheEntryA", SetLastError:=True, CharSet:=CharSet.Ansi, ExactSpelling:=True, CallingConvention:=CallingConvention.StdCall)>
+    Public Function DeleteUrlCacheEntry(<MarshalAs(UnmanagedType.VBByRefStr)> ByRef lpszUrlName As String) As Integer
+    End Function
 End Module
 End Namespace

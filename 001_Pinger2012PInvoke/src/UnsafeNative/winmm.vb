@@ -5,9 +5,11 @@ Namespace UnsafeNative
 <SuppressUnmanagedCodeSecurity()> _
 Public Module winmm
     ''' <summary>
-    ''' The second argument is the flags value. Returns nonzero on success.
+    ''' Nonzero on success. snd_async carries SND_ flags; 1 (SND_ASYNC) returns before the sound
+    ''' finishes.
     ''' </summary>
-    Public Declare Function apisndPlaySound Lib "winmm.dll" Alias "sndPlaySoundA" (ByRef FileName As String, ByVal snd_async As Integer) As Integer
-
+    <DllImport("winmm", EntryPoint:="sndPlaySoundA", SetLastError:=True, CharSet:=CharSet.Ansi, ExactSpelling:=True, CallingConvention:=CallingConvention.StdCall)>
+    Public Function apisndPlaySound(<MarshalAs(UnmanagedType.VBByRefStr)> ByRef FileName As String, ByVal snd_async As Integer) As Integer
+    End Function
 End Module
 End Namespace

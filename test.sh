@@ -1,0 +1,24 @@
+#!/usr/bin/env bash
+# Builds everything and runs the tests. The tests ping and fetch, so where ../shared/isolated is
+# there (as root) they run inside its network namespace, with the web stand-in beside them, and
+# under xvfb-run when there is no display.
+set -euo pipefail
+cd "$(dirname "$0")"
+if [ "${1:-}" != "--inside" ]; then
+  dotnet build WirelessWizard.sln -nologo -v q
+  if [ -x ../shared/isolated ] && [ "$(id -u)" = 0 ]; then
+    exec ../shared/isolated bash "$PWD/test.sh" --inside
+  fi
+fi
+export MONO_IOMAP=all
+runner=$(ls -d ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe)
+tests=tests/WirelessWizard.Tests/bin/Debug/net48/WirelessWizard.Tests.dll
+run=(mono "$runner" "$tests" -parallel none -xml /tmp/wirelesswizard-tests.xml)
+if [ -z "${DISPLAY:-}" ]; then run=(xvfb-run -a -s "-screen 0 1024x768x24" "${run[@]}"); fi
+status=0
+"${run[@]}" || status=$?
+# The closing line CI reads.
+python3 -c "
+import xml.etree.ElementTree as E; a=E.parse('/tmp/wirelesswizard-tests.xml').getroot().find('assembly')
+print(f\"{int(a.get('passed'))} passed, {int(a.get('failed'))+int(a.get('errors', 0))} failed, {a.get('skipped')} skipped\")"
+exit $status
