@@ -5,15 +5,17 @@
 set -euo pipefail
 cd "$(dirname "$0")"
 if [ "${1:-}" != "--inside" ]; then
-  dotnet build WirelessWizard.sln -nologo -v q
+  dotnet build WirelessWizard.sln -nologo -v q -clp:ErrorsOnly
   if [ -x ../shared/isolated ] && [ "$(id -u)" = 0 ]; then
     exec ../shared/isolated bash "$PWD/test.sh" --inside
   fi
 fi
 export MONO_IOMAP=all
-runner=$(ls -d ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe)
-tests=tests/WirelessWizard.Tests/bin/Debug/net48/WirelessWizard.Tests.dll
-run=(mono "$runner" "$tests" -parallel none -xml /tmp/wirelesswizard-tests.xml)
+bin=tests/WirelessWizard.Tests/bin/Debug/net48
+# The runner goes beside the tests, so that My.Application.Info.DirectoryPath is the program's folder.
+cp ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/* "$bin/"
+export PATH="$PWD/$bin/system32:$PATH"
+run=(mono "$bin/xunit.console.exe" "$bin/WirelessWizard.Tests.dll" -parallel none -noshadow -xml /tmp/wirelesswizard-tests.xml)
 if [ -z "${DISPLAY:-}" ]; then run=(xvfb-run -a -s "-screen 0 1024x768x24" "${run[@]}"); fi
 status=0
 "${run[@]}" || status=$?

@@ -418,7 +418,7 @@ namchng:
         Else
             stat.BackColor = System.Drawing.Color.Red
             tray.Icon = System.Drawing.Icon.FromHandle(New Bitmap(redicon.Image).GetHicon())
-            statusText = IIf(LangSetup = "Spanish", "Sin conexión. Use Prueba & Arreglo.", "No connection. Use Test & Fix.")
+            statusText = IIf(LangSetup = "Spanish", "Sin conexión. Use Prueba && Arreglo.", "No connection. Use Test && Fix.")
             InitialRed = 1
         End If
         wrdstat.Text = IIf(gwStatus = 0, gwTime & " ms", "")

@@ -401,12 +401,14 @@ Friend Class frmOptions
         ' Network Profile Update
         DWNsource = "http://www.tornedex.com/providers/sync.php"
         DWNdest = My.Application.Info.DirectoryPath & "\publicdb.tmp"
+        DownloadFile(DWNsource, DWNdest)
 
         DWNsource = "http://www.tornedex.com/providers/dbcsvkey.php"
         DWNdest = My.Application.Info.DirectoryPath & "\netmap.tmp"
+        DownloadFile(DWNsource, DWNdest)
 
-        System.IO.File.Copy(My.Application.Info.DirectoryPath & "\publicdb.tmp", My.Application.Info.DirectoryPath & "\publicdb.ini")
-        System.IO.File.Copy(My.Application.Info.DirectoryPath & "\netmap.tmp", My.Application.Info.DirectoryPath & "\netmap.bin")
+        System.IO.File.Copy(My.Application.Info.DirectoryPath & "\publicdb.tmp", My.Application.Info.DirectoryPath & "\publicdb.ini", True)
+        System.IO.File.Copy(My.Application.Info.DirectoryPath & "\netmap.tmp", My.Application.Info.DirectoryPath & "\netmap.bin", True)
 
         Dim result As DialogResult = MessageBox.Show("Network Profiles Updated!" & Environment.NewLine & _
         "Program will restart.", "Update Info", MessageBoxButtons.OK, MessageBoxIcon.Information)

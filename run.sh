@@ -1,0 +1,20 @@
+#!/usr/bin/env bash
+# Starts Wireless Wizard off Windows: builds it if needed, starts the web stand-in and points the
+# program at it, and runs it under Mono (under xvfb-run when there is no display). Run it through
+# ../shared/isolated so that nothing it pings or fetches leaves this machine:
+#   ../shared/isolated ./run.sh
+set -euo pipefail
+cd "$(dirname "$0")"
+bin=002_WirelessWizard/src/bin/Debug/net48
+[ -f "$bin/WirelessWizard.exe" ] || dotnet build 002_WirelessWizard/src/WirelessWizard.vbproj -nologo -v q -clp:ErrorsOnly
+# Settings, the registry file and the trusted CA live in a home of the program's own.
+export HOME="${WW_HOME:-$PWD/.run-home}"
+mkdir -p "$HOME"
+source stubs/web/start.sh "$HOME/web"
+export MONO_IOMAP=all
+export PATH="$PWD/$bin/system32:$PATH"
+if [ -z "${DISPLAY:-}" ]; then
+  xvfb-run -a -s "-screen 0 1024x768x24" mono "$bin/WirelessWizard.exe" "$@"
+else
+  mono "$bin/WirelessWizard.exe" "$@"
+fi
