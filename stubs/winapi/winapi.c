@@ -63,7 +63,12 @@ int inet_addr_stub(const char *s)
 /* ---- kernel32 ---- */
 int GetCurrentProcess(void) { return -1; }
 
-void Sleep(int ms) { if (ms > 0) usleep((useconds_t)ms * 1000); }
+void Sleep(int ms)
+{
+    /* Mono's signals can cut a sleep short; the rest is slept again. */
+    struct timespec left = { ms / 1000, (ms % 1000) * 1000000L };
+    while (ms > 0 && nanosleep(&left, &left) < 0 && errno == EINTR) {}
+}
 
 /* The stand-in's own system folder: system32 beside this library, where netsh.exe lies. */
 int GetSystemDirectoryA(char *path, int size)
@@ -205,7 +210,10 @@ int IcmpSendEcho(int handle, int dest, const char *data, int size, int options, 
     for (;;) {
         long left = timeout - (now_ms() - start);
         struct pollfd p = { .fd = fd, .events = POLLIN };
-        if (left <= 0 || poll(&p, 1, (int)left) <= 0) break;
+        if (left <= 0) break;
+        int ready = poll(&p, 1, (int)left);
+        if (ready < 0 && errno == EINTR) continue;
+        if (ready <= 0) break;
         unsigned char in[2048];
         struct sockaddr_in from;
         socklen_t fromlen = sizeof from;
@@ -304,7 +312,9 @@ int URLDownloadToFileA(int caller, const char *url, const char *file, int reserv
         _exit(127);
     }
     int status;
-    if (pid < 0 || waitpid(pid, &status, 0) < 0) return INET_E_DOWNLOAD_FAILURE;
+    if (pid < 0) return INET_E_DOWNLOAD_FAILURE;
+    while (waitpid(pid, &status, 0) < 0)
+        if (errno != EINTR) return INET_E_DOWNLOAD_FAILURE;
     return WIFEXITED(status) && WEXITSTATUS(status) == 0 ? 0 : INET_E_DOWNLOAD_FAILURE;
 }
 
