@@ -333,7 +333,7 @@ Partial Friend Class Form1
 		Next nn
 	End Sub
 	
-	Private Sub Combo1_SelectionChangeCommitted(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Combo1.SelectionChangeCommitted
+	Friend Sub Combo1_SelectionChangeCommitted(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Combo1.SelectionChangeCommitted
 		Dim dnaddresses(20) As String
         Dim tmpAddresses(12) As String
         Dim inaddr As String
@@ -495,6 +495,117 @@ Partial Friend Class Form1
         Formtest.DefInstance.Picture1.Visible = False
         RestoreFromTray()
         Formtest.DefInstance.ShowDialog()
+    End Sub
+
+    Private Sub setmnu_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles setmnu.Click, settmnu.Click
+        RestoreFromTray()
+        frmOptions.DefInstance.ShowDialog()
+    End Sub
+
+    Private Sub tfmnu_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tfmnu.Click, tnmmnu.Click
+        tstnow_Click(tstnow, New System.EventArgs())
+    End Sub
+
+    Private Sub bestchan_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bestchan.Click, bestchanmnu.Click, bestchantmnu.Click
+        RestoreFromTray()
+        frmchnllist.DefInstance.ShowDialog()
+    End Sub
+
+    Private Sub netranktest_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles netranktest.Click, bandtest.Click, rbtmnu.Click, rbttmnu.Click
+        RestoreFromTray()
+        frmNetRank.DefInstance.ShowDialog()
+    End Sub
+
+    ''' <summary>Network detail: what netsh says of the wireless interface.</summary>
+    Private Sub siamnu_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles siamnu.Click, siatmnu.Click, netinfoLbl.Click
+        MessageBox.Show(VistaDETAIL(), siamnu.Text.Replace("&&", "&"))
+    End Sub
+
+    ''' <summary>IP configuration: each adapter with its gateway, then the DNS servers.</summary>
+    Private Sub sicmnu_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles sicmnu.Click
+        MessageBox.Show(LocalIPAddresses(Environment.NewLine) & Environment.NewLine & "DNS:" & Environment.NewLine & DisplayDnsAddresses1(), sicmnu.Text)
+    End Sub
+
+    Private Sub oncmnu_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles oncmnu.Click, onctmnu.Click, Label11.Click
+        shell32.ShellExecute(Me.Handle.ToInt32, "open", "ncpa.cpl", Nothing, Nothing, 1)
+    End Sub
+
+    Private Sub abmnu_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles abmnu.Click, abtmnu.Click
+        MessageBox.Show(Me.Text & Environment.NewLine & "Version release date - January, 2018" & Environment.NewLine & "Wireless Wizard is a licensed product of Tornedex, Inc.  Copyright 2007", "About")
+    End Sub
+
+    ''' <summary>Feedback and send to a friend: a message in the webmail the settings choose.</summary>
+    Private Sub pfmnu_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pfmnu.Click, pftmnu.Click, swfmnu.Click, swftmnu.Click
+        shell32.ShellExecute(Me.Handle.ToInt32, "open", WebMailCustom, Nothing, Nothing, 1)
+    End Sub
+
+    ''' <summary>The profile of the network in use, where it is added or changed.</summary>
+    Private Sub anwmnu_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles anwmnu.Click, anwtmnu.Click, Label8.Click, AddedBy.Click, Image1.Click, Label9.Click
+        shell32.ShellExecute(Me.Handle.ToInt32, "open", "http://www.tornedex.com/providers/?publicip=" & MainPublicIp & "&gtw=" & MainGateway, Nothing, Nothing, 1)
+    End Sub
+
+    Private Sub signinbutt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles signinbutt.Click, signinmbutt.Click
+        sommnu_Click(sender, e)
+    End Sub
+
+    ''' <summary>The search: the box's words, near the network's place when Local Search is ticked.</summary>
+    Private Sub srchbutt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles srchbutt.Click, srchbutthot.Click, srchmnu.Click
+        Dim words As String = googletxt.Text
+        If localsrch.CheckState = CheckState.Checked And LocalSrchTxt <> "" Then words = words & " " & LocalSrchTxt
+        shell32.ShellExecute(Me.Handle.ToInt32, "open", "http://www.google.com/search?q=" & Uri.EscapeDataString(words), Nothing, Nothing, 1)
+    End Sub
+
+    Private Sub rtstmnu_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rtstmnu.Click, Label10.Click
+        tmrAutoping_Tick(tmrAutoping, New System.EventArgs())
+    End Sub
+
+    Private Sub cfumnu_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cfumnu.Click, cfutmnu.Click, chkupd.Click, updLbl.Click
+        frmOptions.DefInstance.chkupdate_Click(sender, e)
+    End Sub
+
+    Private Sub unpmnu_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles unpmnu.Click
+        frmOptions.DefInstance.netprof_Click(sender, e)
+    End Sub
+
+    Private Sub rstmnu_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rstmnu.Click
+        Me.Hide()
+        Process.Start(New ProcessStartInfo(Application.ExecutablePath))
+        Close()
+    End Sub
+
+    ''' <summary>Exit: closing a hidden window ends the program (Form1_Closed).</summary>
+    Private Sub emnu_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles emnu.Click, exmnu.Click
+        Me.Hide()
+        Close()
+    End Sub
+
+    ''' <summary>updLbl blinks while a newer version waits; chkupdate_Click stops it.</summary>
+    Private Sub blicktmr_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles blicktmr.Tick
+        updLbl.Visible = Not updLbl.Visible
+    End Sub
+
+    ''' <summary>Three clicks on the secret picture within five seconds.</summary>
+    Private Sub lblSecret_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lblSecret.Click
+        EasterEggCount += 1
+        tmrEasterEgg.Enabled = True
+        If EasterEggCount >= 3 Then
+            EasterEggCount = 0
+            frmDonate.ShowDialog()
+        End If
+    End Sub
+
+    Private Sub tmrEasterEgg_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tmrEasterEgg.Tick
+        tmrEasterEgg.Enabled = False
+        EasterEggCount = 0
+    End Sub
+
+    ''' <summary>The ping rank stops by itself 15 minutes after it started.</summary>
+    Private Sub tmrMaxRun_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tmrMaxRun.Tick
+        If Not tmrPing.Enabled And teststart.Visible Then
+            StopTime = DateTime.Now
+        ElseIf DateTime.Now > StopTime.AddSeconds(900) Then
+            lblRank_Click(lblRank, New System.EventArgs())
+        End If
     End Sub
 
 End Class
