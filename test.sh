@@ -22,7 +22,7 @@ bin=tests/WirelessWizard.Tests/bin/Debug/net48
 # The runner goes beside the tests, so that My.Application.Info.DirectoryPath is the program's folder.
 cp "${NUGET_PACKAGES:-$real_home/.nuget/packages}"/xunit.runner.console/2.9.3/tools/net48/* "$bin/"
 export PATH="$PWD/$bin/system32:$PATH"
-run=(mono "$bin/xunit.console.exe" "$bin/WirelessWizard.Tests.dll" -parallel none -noshadow -xml /tmp/wirelesswizard-tests.xml)
+run=(mono "$bin/xunit.console.exe" "$bin/WirelessWizard.Tests.exe" -parallel none -noshadow -xml /tmp/wirelesswizard-tests.xml)
 if [ -z "${DISPLAY:-}" ]; then run=(xvfb-run -a -s "-screen 0 1024x768x24" "${run[@]}"); fi
 status=0
 "${run[@]}" || status=$?

@@ -17,7 +17,7 @@ for dll in wsock32 kernel32 icmp iphlpapi shell32 urlmon wininet Wininet winmm u
 done
 for asm in "$out"/*.dll "$out"/*.exe; do
   [ -f "$asm" ] || continue
-  case "$(basename "$asm")" in Pinger2012PInvoke.dll|WirelessWizard.exe|*Tests.dll|*Example.exe) ;; *) continue ;; esac
+  case "$(basename "$asm")" in Pinger2012PInvoke.dll|WirelessWizard.exe|*Tests.exe|*Example.exe) ;; *) continue ;; esac
   cfg="$asm.config"
   if [ -f "$cfg" ] && grep -q "<configuration>" "$cfg"; then
     grep -v "<dllmap " "$cfg" | sed "s#</configuration>#$maps</configuration>#" > "$cfg.tmp" && mv "$cfg.tmp" "$cfg"

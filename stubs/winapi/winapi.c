@@ -27,7 +27,29 @@
 #include <time.h>
 #include <unistd.h>
 
+#include <stdarg.h>
+
 #define PTR(p) ((void *)(uintptr_t)(uint32_t)(p))
+
+/* One line naming a call that is reported, not performed: to stderr, and to $WINAPI_LOG if set. */
+static void report(const char *fmt, ...)
+{
+    va_list args;
+    va_start(args, fmt);
+    fputs("[winapi] ", stderr);
+    vfprintf(stderr, fmt, args);
+    fputc('\n', stderr);
+    va_end(args);
+    const char *log = getenv("WINAPI_LOG");
+    FILE *f = log && *log ? fopen(log, "a") : NULL;
+    if (f) {
+        va_start(args, fmt);
+        vfprintf(f, fmt, args);
+        fputc('\n', f);
+        va_end(args);
+        fclose(f);
+    }
+}
 #define S(s) ((s) ? (s) : "")
 
 /* ---- wsock32 ---- */
@@ -256,28 +278,28 @@ typedef struct { int32_t cbSize, hWnd, uID, uFlags, uCallbackMessage, hIcon; cha
 
 int Shell_NotifyIconA(int message, NOTIFYICONDATA_VB *data)
 {
-    fprintf(stderr, "[winapi] Shell_NotifyIcon message=%d tip=\"%.64s\"\n", message, data ? data->szTip : "");
+    report("Shell_NotifyIcon message=%d tip=\"%.64s\"", message, data ? data->szTip : "");
     return 1;
 }
 
 int ShellExecuteA(int hwnd, const char *op, const char *file, const char *params, const char *dir, int show)
 {
     (void)hwnd;
-    fprintf(stderr, "[winapi] ShellExecute op=\"%s\" file=\"%s\" params=\"%s\" dir=\"%s\" show=%d\n", S(op), S(file), S(params), S(dir), show);
+    report("ShellExecute op=\"%s\" file=\"%s\" params=\"%s\" dir=\"%s\" show=%d", S(op), S(file), S(params), S(dir), show);
     return 42;
 }
 
-int SetForegroundWindow(int hwnd) { fprintf(stderr, "[winapi] SetForegroundWindow hwnd=%d\n", hwnd); return 1; }
+int SetForegroundWindow(int hwnd) { report("SetForegroundWindow hwnd=%d", hwnd); return 1; }
 
 intptr_t SendMessageW(intptr_t hwnd, int msg, intptr_t wparam, intptr_t lparam)
 {
-    fprintf(stderr, "[winapi] SendMessageW hwnd=%ld msg=0x%x wparam=%ld lparam=0x%lx\n", (long)hwnd, msg, (long)wparam, (long)lparam);
+    report("SendMessageW hwnd=%ld msg=0x%x wparam=%ld lparam=0x%lx", (long)hwnd, msg, (long)wparam, (long)lparam);
     return 0;
 }
 
-int DeleteUrlCacheEntryA(const char *url) { fprintf(stderr, "[winapi] DeleteUrlCacheEntry url=\"%s\"\n", S(url)); return 1; }
+int DeleteUrlCacheEntryA(const char *url) { report("DeleteUrlCacheEntry url=\"%s\"", S(url)); return 1; }
 
-int sndPlaySoundA(const char *sound, int flags) { fprintf(stderr, "[winapi] sndPlaySound sound=\"%s\" flags=%d\n", S(sound), flags); return 1; }
+int sndPlaySoundA(const char *sound, int flags) { report("sndPlaySound sound=\"%s\" flags=%d", S(sound), flags); return 1; }
 
 #define MMSYSERR_BADDEVICEID 2
 #define MMSYSERR_INVALHANDLE 5
@@ -303,9 +325,10 @@ int URLDownloadToFileA(int caller, const char *url, const char *file, int reserv
     pid_t pid = fork();
     if (pid == 0) {
         execlp("python3", "python3", "-c",
-               "import sys, urllib.request\n"
+               "import sys, urllib.parse, urllib.request\n"
                "try:\n"
-               "    with urllib.request.urlopen(sys.argv[1], timeout=30) as r: body = r.read()\n"
+               "    url = urllib.parse.quote(sys.argv[1], safe=\":/?&=%#+@;,~\")\n"
+               "    with urllib.request.urlopen(url, timeout=30) as r: body = r.read()\n"
                "except Exception as e: sys.exit('[winapi] URLDownloadToFile %s: %s' % (sys.argv[1], e))\n"
                "with open(sys.argv[2], 'wb') as f: f.write(body)",
                S(url), path, (char *)NULL);

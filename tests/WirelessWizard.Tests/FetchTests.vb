@@ -1,0 +1,89 @@
+''' <summary>The jobs that fetch, against the web stand-in, with data of the tests' own.</summary>
+<Collection("Forms")>
+Public Class FetchTests
+    Private Shared ReadOnly WebData As String = Environment.GetEnvironmentVariable("WEB_DATA")
+
+    <Fact>
+    Public Sub PublicAddressFoundInTheDatabaseNamesTheNetwork()
+        Dim window As Form1 = MainWindow()
+        ' The stand-in answers with the caller's address, here the loopback one.
+        pipfile = {"", "192.0.2.1", "Elsewhere", "OTHER", "Porto, Portugal", "10.0.0.1", "",
+                   "127.0.0.1", "TestNet", "EXAMPLE NET", "Anytown, CA, US", "192.168.7.1", "ann@example.com", "", "", "", "", ""}
+        PublicData = 12
+        pipi = 13
+        window.TestNewNetwork()
+        Assert.Equal("127.0.0.1", MainPublicIp)
+        Assert.Equal("Network: TestNet", window.netnameLbl.Text)
+        Assert.Equal("Provider: Example Net", window.Provider.Text)
+        Assert.Equal("US - CA, Anytown", window.Citylbl.Text)
+        Assert.Equal("192.168.7.1", MainGateway)
+        Assert.Equal("Network added by ann (1)", window.AddedBy.Text)
+        LoadPublicDb()
+    End Sub
+
+    <Fact>
+    Public Sub UpdateCheckComparesTheServedVersion()
+        Dim window As Form1 = MainWindow()
+        IO.File.WriteAllText(IO.Path.Combine(WebData, "ver8.txt"), window.Text)
+        Using answers As New Dialogs(DialogResult.No)
+            frmOptions.DefInstance.chkupdate_Click(Nothing, EventArgs.Empty)
+            IO.File.WriteAllText(IO.Path.Combine(WebData, "ver8.txt"), "Wireless Wizard 6.0")
+            frmOptions.DefInstance.chkupdate_Click(Nothing, EventArgs.Empty)
+            Assert.Equal({"Update Info: You are using current version.",
+                          "Update Info: New version available! Download and install Wireless Wizard 6.0 ?"}, answers.Said)
+        End Using
+        IO.File.Delete(IO.Path.Combine(WebData, "ver8.txt"))
+    End Sub
+
+    <Fact>
+    Public Sub ProfileUpdateReplacesTheDatabaseAndRestarts()
+        Dim folder As String = AppDomain.CurrentDomain.BaseDirectory
+        Dim database As String = IO.Path.Combine(folder, "publicdb.ini")
+        Dim original As String = IO.File.ReadAllText(database)
+        IO.File.WriteAllText(IO.Path.Combine(WebData, "sync.php"), "198.51.100.9" & vbCrLf & "FreshNet" & vbCrLf)
+        Dim marker As String = IO.Path.Combine(folder, "restarted.txt")
+        IO.File.Delete(marker)
+        Try
+            Dim child As Process = Process.Start(New ProcessStartInfo("mono", """" & IO.Path.Combine(folder, "WirelessWizard.Tests.exe") & """ --profile-update") With {.UseShellExecute = False})
+            Assert.True(child.WaitForExit(60000))
+            Assert.Equal("198.51.100.9" & vbCrLf & "FreshNet" & vbCrLf, IO.File.ReadAllText(database))
+            Dim waited As Integer = 0
+            Do While Not IO.File.Exists(marker) And waited < 100
+                Threading.Thread.Sleep(100) : waited += 1
+            Loop
+            Assert.True(IO.File.Exists(marker), "the program started again")
+        Finally
+            IO.File.WriteAllText(database, original)
+            IO.File.Delete(IO.Path.Combine(WebData, "sync.php"))
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub NetRankScoresEachStageAndSubmitsTheTotal()
+        Dim rank As frmNetRank = frmNetRank.DefInstance
+        rank.tmrStart.Enabled = False
+        SetField(rank, "s1", 100.0R)
+        SetField(rank, "s2", 102.0R)
+        SetField(rank, "totalrank", 0)
+        CallPrivate(rank, "DWNLComplete")
+        Assert.Equal("31628kbps", rank.bndwLbl.Text)
+        Assert.Equal("30/50", rank.partrank(0).Text)
+        rank.avgtime.Text = "20"
+        rank.jittpack.Text = "3"
+        rank.misspack.Text = "0.5"
+        SetField(rank, "testcount", 105)
+        CallPrivate(rank, "Resulting")
+        Assert.Equal("9/15", rank.partrank(1).Text)
+        SetField(rank, "testcount", 205)
+        CallPrivate(rank, "Resulting")
+        Assert.Equal("11/15", rank.partrank(3).Text)
+        SetField(rank, "testcount", 300)
+        CallPrivate(rank, "Resulting")
+        Assert.Equal("12/15", rank.partrank(2).Text)
+        Dim security As Integer = If(WirelessType() = "Ethernet", 5, 0)
+        Assert.Equal("Network Score = " & (62 + security) & "/100" & Environment.NewLine & "Very Good Connection", rank.Label5.Text)
+        Dim scores As String = IO.File.ReadAllText(IO.Path.Combine(Environment.GetEnvironmentVariable("HOME"), "web", "scores.txt"))
+        Assert.Contains("score=" & (62 + security), scores)
+        rank.Close()
+    End Sub
+End Class
