@@ -166,12 +166,24 @@ Namespace Artinsoft.VB6.Gui
             End Using
         End Sub
 
+        ''' <summary>
+        ''' VB6 drew shapes straight on their container: the area around the shape takes the colour of
+        ''' the control behind it, or of the container.
+        ''' </summary>
         Protected Overrides Sub OnPaintBackground(e As PaintEventArgs)
-            If Parent IsNot Nothing Then
-                Using b As New SolidBrush(Parent.BackColor)
-                    e.Graphics.FillRectangle(b, ClientRectangle)
-                End Using
-            End If
+            If Parent Is Nothing Then Return
+            Dim behind As Color = Parent.BackColor
+            Dim centre As New Point(Left + Width \ 2, Top + Height \ 2)
+            For i As Integer = Parent.Controls.GetChildIndex(Me) + 1 To Parent.Controls.Count - 1
+                Dim other As Control = Parent.Controls(i)
+                If other.Visible AndAlso other.Bounds.Contains(centre) AndAlso other.Width * other.Height > Width * Height Then
+                    behind = other.BackColor
+                    Exit For
+                End If
+            Next
+            Using b As New SolidBrush(behind)
+                e.Graphics.FillRectangle(b, ClientRectangle)
+            End Using
         End Sub
     End Class
 
