@@ -243,6 +243,7 @@ Friend Class frmOptions
 		Label4.BackColor = Color1
         Label5.BackColor = Color1
         Label6.BackColor = Color1
+		ScanCard()
 		langbox.Text = "English"
 		If LangSetup = "Spanish" Then
 			langbox.Text = "Espanol"
