@@ -74,6 +74,7 @@ Module Module1
     ''' <summary>Reads the settings that frmOptions saves.</summary>
     Public Sub LoadSettings()
         AutopingInTray = (GetSetting("TornedexLinkTest", "Settings", "Autoping", "0") = "0")
+        AutopingTime = CInt(Val(GetSetting("TornedexLinkTest", "Settings", "AutopingTime", "30")))
         Dim noStartInTray As String = GetSetting("TornedexLinkTest", "Settings", "NoStartInTray", "")
         StartInTray = Not (Val(noStartInTray) = CheckState.Checked Or noStartInTray = "")
         Dim webmailbx As String = GetSetting("TornedexLinkTest", "Settings", "PreferredWebmail", "")

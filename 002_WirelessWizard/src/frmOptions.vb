@@ -51,6 +51,7 @@ Friend Class frmOptions
         If apingCombo.Text = "30 sec" Then
             AutopingTime = 30
         End If
+        SaveSetting("TornedexLinkTest", "Settings", "AutopingTime", CStr(AutopingTime))
     End Sub
 
 	Private Sub copylbl_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles copylbl.Click

@@ -95,6 +95,7 @@ Public Class TestAndFixTests
         options.chkStartTray.CheckState = CheckState.Checked
         options.chkAutoping.CheckState = CheckState.Unchecked
         options.databaseChk.CheckState = CheckState.Unchecked
+        options.apingCombo.Text = "60 sec"
         options.langbox.Text = "Espanol"
         CallPrivate(options, "langbox_SelectionChangeCommitted", options.langbox, EventArgs.Empty)
         options.Close()
@@ -105,10 +106,12 @@ Public Class TestAndFixTests
         LoadSettings()
         Assert.True(StartInTray)
         Assert.False(AutopingInTray)
+        Assert.Equal(60, AutopingTime)
         Assert.Equal("local", GetSetting("TornedexLinkTest", "Settings", "NewNetwork", ""))
         LangSetup = "English"
         SaveSetting("TornedexLinkTest", "Settings", "NoStartInTray", "1")
         SaveSetting("TornedexLinkTest", "Settings", "Autoping", "0")
+        SaveSetting("TornedexLinkTest", "Settings", "AutopingTime", "30")
         LoadSettings()
     End Sub
 End Class
