@@ -35,7 +35,7 @@ Public Class Form1JobsTests
             Environment.SetEnvironmentVariable("NETSH_DATA", Nothing)
             Assert.Contains("SSID                   : CafeNet", answers.Said(0))
             Dim loopback As String = Net.NetworkInformation.NetworkInterface.GetAllNetworkInterfaces()(0).Description
-            Assert.StartsWith("Show IP configuration: ", answers.Said(1))
+            Assert.StartsWith(window.sicmnu.Text & ": ", answers.Said(1))
             Assert.Contains(loopback, answers.Said(1))
             Assert.Contains("DNS:", answers.Said(1))
         End Using

@@ -9,7 +9,7 @@ Public Class Form1Tests
         Assert.Equal(modIP.WirelessType(), window.wtypelbl.Text)
         Assert.StartsWith("Network: ", window.netnameLbl.Text)
         Assert.StartsWith("Provider: ", window.Provider.Text)
-        Assert.Contains("Running initial test", window.nstatus.Text)
+        Assert.StartsWith("  Current status:", window.nstatus.Text)
         Assert.Equal(11, window.Combo1.Items.Count)
         Assert.Equal("www.google.co.uk", window.Combo1.Text)
         Assert.True(PublicData > 0, "publicdb.ini is read at the start")
