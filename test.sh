@@ -13,14 +13,14 @@ fi
 export MONO_IOMAP=all
 # A scratch home for the settings and the registry file; the web stand-in serves what the tests
 # put in WEB_DATA.
-real_home=$HOME
+packages=$(dotnet nuget locals global-packages -l | sed 's/^global-packages: *//')
 export HOME=$(mktemp -d)
 export WEB_DATA="$HOME/web-data"
 mkdir -p "$WEB_DATA"
 source stubs/web/start.sh "$HOME/web"
 bin=tests/WirelessWizard.Tests/bin/Debug/net48
 # The runner goes beside the tests, so that My.Application.Info.DirectoryPath is the program's folder.
-cp "${NUGET_PACKAGES:-$real_home/.nuget/packages}"/xunit.runner.console/2.9.3/tools/net48/* "$bin/"
+cp "$packages"/xunit.runner.console/2.9.3/tools/net48/* "$bin/"
 export PATH="$PWD/$bin/system32:$PATH"
 run=(mono "$bin/xunit.console.exe" "$bin/WirelessWizard.Tests.exe" -parallel none -noshadow -xml /tmp/wirelesswizard-tests.xml)
 if [ -z "${DISPLAY:-}" ]; then run=(xvfb-run -a -s "-screen 0 1024x768x24" "${run[@]}"); fi

@@ -103,7 +103,7 @@ Partial Friend Class Form1
 	End Sub
 	
 	Private Sub netranklbl_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles netranklbl.Click
-        frmNetRank.ShowDialog()
+        frmNetRank.DefInstance.ShowDialog()
     End Sub
 	
 	Private Sub nstatus_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles nstatus.Click
