@@ -77,10 +77,6 @@ Module Module1
         AutopingTime = CInt(Val(GetSetting("TornedexLinkTest", "Settings", "AutopingTime", "30")))
         Dim noStartInTray As String = GetSetting("TornedexLinkTest", "Settings", "NoStartInTray", "")
         StartInTray = Not (Val(noStartInTray) = CheckState.Checked Or noStartInTray = "")
-        Dim webmailbx As String = GetSetting("TornedexLinkTest", "Settings", "PreferredWebmail", "")
-        If webmailbx = "Hotmail/MSN" Then WebMailCustom = "http://www.hotmail.com"
-        If webmailbx = "GMail" Then WebMailCustom = "http://www.gmail.com"
-        If webmailbx = "Yahoo Mail" Then WebMailCustom = "http://www.yahoo.com"
     End Sub
 
     ''' <summary>Reads publicdb.ini beside the program into pipfile, one line an entry from 1.</summary>
