@@ -541,7 +541,7 @@ Partial Friend Class Form1
 
     ''' <summary>The profile of the network in use, where it is added or changed.</summary>
     Private Sub anwmnu_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles anwmnu.Click, anwtmnu.Click, Label8.Click, AddedBy.Click, Image1.Click, Label9.Click
-        shell32.ShellExecute(Me.Handle.ToInt32, "open", "http://www.tornedex.com/providers/?publicip=" & MainPublicIp & "&gtw=" & MainGateway, Nothing, Nothing, 1)
+        shell32.ShellExecute(Me.Handle.ToInt32, "open", "http://www.tornedex.com/providers/", Nothing, Nothing, 1)
     End Sub
 
     Private Sub signinbutt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles signinbutt.Click, signinmbutt.Click

@@ -271,11 +271,11 @@ Partial Friend Class Formtest
                 clink.Text = VistaSIGNAL()
                 clink.ForeColor = IIf(Val(clink.Text) >= 40, Color.Lime, Color.Red)
             Else
-                clink.Text = IIf(WirelessType() = "", "N/A", WirelessType())
+                clink.Text = IIf(WirelessType() = "", IIf(LangSetup = "Spanish", "N/D", "N/A"), WirelessType())
                 clink.ForeColor = Color.Lime
             End If
         ElseIf cinet.Text = "" Then
-            Verdict(cinet, SocketsInitialize() AndAlso PingS(Text1.Text, PingCmdSize, echo) = 0)
+            Verdict(cinet, SocketsInitialize() AndAlso PingS(GetIPFromHostName("www.google.com"), PingCmdSize, echo) = 0)
             SocketsCleanup()
         ElseIf cazul.Text = "" Then
             Verdict(cazul, SocketsInitialize() AndAlso PingS(Form1.DefInstance.Tadresa.Text, PingCmdSize, echo) = 0)
@@ -284,24 +284,25 @@ Partial Friend Class Formtest
             tmrtest.Enabled = False
             Dim gateway As Boolean = cip.ForeColor = Color.Lime, link As Boolean = clink.ForeColor = Color.Lime
             Dim internet As Boolean = cinet.ForeColor = Color.Lime, provider As Boolean = cazul.ForeColor = Color.Lime
-            csign.Text = IIf(internet, "OK", IIf(provider, "Sign in", "N/A"))
+            Dim spanish As Boolean = LangSetup = "Spanish"
+            csign.Text = IIf(internet, "OK", IIf(provider, IIf(spanish, "Entrar", "Sign in"), IIf(spanish, "N/D", "N/A")))
             csign.ForeColor = IIf(internet, Color.Lime, Color.Red)
             If Not gateway Then
-                sumar.Text = "No valid IP address: the network gave none. Check that the adapter is on and connected (Open Network Connections)."
+                sumar.Text = IIf(spanish, "Sin dirección IP válida: la red no dio ninguna. Compruebe que el adaptador esté encendido y conectado (Abrir Conexiones de Red).", "No valid IP address: the network gave none. Check that the adapter is on and connected (Open Network Connections).")
             ElseIf Not provider Then
-                sumar.Text = "The router does not answer. Switch it off and on again, then test again."
+                sumar.Text = IIf(spanish, "El router no responde. Apáguelo y enciéndalo de nuevo, luego pruebe otra vez.", "The router does not answer. Switch it off and on again, then test again.")
             ElseIf Not internet Then
-                sumar.Text = "You are on the network but not on the Internet. Sign in to the network, or check the address chosen."
+                sumar.Text = IIf(spanish, "Está en la red pero no en Internet. Entre en la red, o revise la dirección elegida.", "You are on the network but not on the Internet. Sign in to the network, or check the address chosen.")
             ElseIf Not link Then
-                sumar.Text = "The wireless signal is weak. Move closer, or aim the antenna with Advanced Ping / Aim Wireless."
+                sumar.Text = IIf(spanish, "La señal inalámbrica es débil. Acérquese, o apunte la antena con Ping Avanzado / Apuntar Inalámbrico.", "The wireless signal is weak. Move closer, or aim the antenna with Advanced Ping / Aim Wireless.")
             Else
-                sumar.Text = "Your connection works. No fix is needed."
+                sumar.Text = IIf(spanish, "Su conexión funciona. No hace falta ningún arreglo.", "Your connection works. No fix is needed.")
             End If
         End If
     End Sub
 
     Private Sub Verdict(ByVal result As Label, ByVal passed As Boolean)
-        result.Text = IIf(passed, "OK", "Failed")
+        result.Text = IIf(passed, "OK", IIf(LangSetup = "Spanish", "Falló", "Failed"))
         result.ForeColor = IIf(passed, Color.Lime, Color.Red)
     End Sub
 

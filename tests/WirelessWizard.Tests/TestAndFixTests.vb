@@ -1,10 +1,9 @@
 ''' <summary>Test &amp; Fix and advanced ping (Formtest), the channel scan and the settings.</summary>
 <Collection("Forms")>
 Public Class TestAndFixTests
-    Private Shared Function Checklist(address As String) As Formtest
+    Private Shared Function Checklist() As Formtest
         MainWindow()
         Dim test As Formtest = Formtest.DefInstance
-        test.Text1.Text = address
         For Each verdict As Label In {test.cip, test.clink, test.cinet, test.cazul, test.csign}
             verdict.Text = ""
         Next
@@ -15,17 +14,21 @@ Public Class TestAndFixTests
     End Function
 
     <Fact>
-    Public Sub ChecklistGivesVerdictsAndAdviceForTheAddress()
-        Dim test As Formtest = Checklist("127.0.0.1")
-        Assert.Equal("OK", test.cinet.Text)
-        Assert.Equal("OK", test.csign.Text)
-        Assert.Equal("Your connection works. No fix is needed.", test.sumar.Text)
-        test = Checklist("unanswered.invalid")
+    Public Sub ChecklistAsksTheGatewayAndAnInternetHostInTheChosenLanguage()
+        ' In the isolated namespace the gateway answers and no Internet host does.
+        Dim test As Formtest = Checklist()
         Assert.Equal("OK", test.cip.Text)
+        Assert.Equal("OK", test.cazul.Text)
         Assert.Equal("Failed", test.cinet.Text)
         Assert.Equal(Color.Red, test.cinet.ForeColor)
         Assert.Equal("Sign in", test.csign.Text)
         Assert.StartsWith("You are on the network but not on the Internet.", test.sumar.Text)
+        LangSetup = "Spanish"
+        test = Checklist()
+        LangSetup = "English"
+        Assert.Equal("Falló", test.cinet.Text)
+        Assert.Equal("Entrar", test.csign.Text)
+        Assert.StartsWith("Está en la red pero no en Internet.", test.sumar.Text)
     End Sub
 
     <Fact>
