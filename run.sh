@@ -13,8 +13,9 @@ mkdir -p "$HOME"
 source stubs/web/start.sh "$HOME/web"
 export MONO_IOMAP=all
 export PATH="$PWD/$bin/system32:$PATH"
-if [ -z "${DISPLAY:-}" ]; then
-  xvfb-run -a -s "-screen 0 1024x768x24" mono "$bin/WirelessWizard.exe" "$@"
-else
-  mono "$bin/WirelessWizard.exe" "$@"
-fi
+# The program's own restarts (Restart, the network profile update, the watchdog) start a new
+# WirelessWizard.exe that inherits its output: cat ends, and run.sh with the web stand-in, the
+# display and the namespace, once the last of them has exited.
+run=(bash -c 'set -o pipefail; "$@" | cat' run mono "$bin/WirelessWizard.exe" "$@")
+if [ -z "${DISPLAY:-}" ]; then run=(xvfb-run -a -s "-screen 0 1024x768x24" "${run[@]}"); fi
+"${run[@]}"
