@@ -7,6 +7,7 @@ set -euo pipefail
 cd "$(dirname "$0")"
 bin=002_WirelessWizard/src/bin/Debug/net48
 [ -f "$bin/WirelessWizard.exe" ] || dotnet build 002_WirelessWizard/src/WirelessWizard.vbproj -nologo -v q -clp:ErrorsOnly
+[ -f stubs/UpdateInstaller/bin/Debug/net48/update.exe ] || dotnet build stubs/UpdateInstaller/UpdateInstaller.vbproj -nologo -v q -clp:ErrorsOnly
 # Settings, the registry file and the trusted CA live in a home of the program's own.
 export HOME="${WW_HOME:-$PWD/.run-home}"
 mkdir -p "$HOME"

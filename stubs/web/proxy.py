@@ -5,7 +5,7 @@ An HTTP proxy (the program's WebClient and URLDownloadToFile follow http_proxy) 
 every URL the code asks for from its own data and the request, and never goes out:
   .../publicip.php          the caller's address, in the line format TestNewNetwork reads
   .../ver8.txt              the version line (data/ver8.txt)
-  .../tornedex8.upd         the update file (data/tornedex8.upd)
+  .../tornedex8.upd         the update installer: the build of stubs/UpdateInstaller, its stand-in
   .../sync.php              the network profile database (data/sync.php)
   .../dbcsvkey.php          the network map (data/dbcsvkey.php)
   .../uc?export=download... the speed test file, of a known size (https)
@@ -30,6 +30,7 @@ HERE = os.path.dirname(os.path.abspath(__file__))
 STATE = os.path.abspath(sys.argv[1] if len(sys.argv) > 1 else "web-state")
 PORT = int(sys.argv[2]) if len(sys.argv) > 2 else 8118
 SPEED_FILE_SIZE = 63256
+UPDATE_INSTALLER = os.path.join(HERE, "..", "UpdateInstaller", "bin", "Debug", "net48", "update.exe")
 lock = threading.Lock()
 
 
@@ -112,6 +113,9 @@ class Handler(http.server.BaseHTTPRequestHandler):
             return (self.client_address[0] + " \r\n").encode()
         if name == "uc" and query.get("export") == ["download"]:
             return bytes(i % 251 for i in range(SPEED_FILE_SIZE))
+        if name == "tornedex8.upd" and os.path.isfile(UPDATE_INSTALLER):
+            with open(UPDATE_INSTALLER, "rb") as f:
+                return f.read()
         if name == "addnetrank.php":
             with lock, open(os.path.join(STATE, "scores.txt"), "a") as f:
                 f.write(urllib.parse.urlencode({k: v[0] for k, v in query.items()}) + "\n")

@@ -35,6 +35,37 @@ Public Class FetchTests
         IO.File.Delete(IO.Path.Combine(WebData, "ver8.txt"))
     End Sub
 
+    ''' <summary>Runs this test program as ChildProcess with the argument, until it ends.</summary>
+    Private Shared Function Child(argument As String) As Process
+        Dim start As New ProcessStartInfo("mono", """" & IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "WirelessWizard.Tests.exe") & """ " & argument) With {.UseShellExecute = False}
+        Dim started As Process = Process.Start(start)
+        Assert.True(started.WaitForExit(60000))
+        Return started
+    End Function
+
+    ''' <summary>Whether the check holds within ten seconds, for what the ended child started.</summary>
+    Private Shared Function Eventually(check As Func(Of Boolean)) As Boolean
+        For waited As Integer = 1 To 100
+            If check() Then Return True
+            Threading.Thread.Sleep(100)
+        Next
+        Return check()
+    End Function
+
+    <Fact>
+    Public Sub UpdateStartsTheDownloadedInstallerAndCloses()
+        Dim log As String = IO.Path.GetTempFileName()
+        IO.File.WriteAllText(IO.Path.Combine(WebData, "ver8.txt"), "Wireless Wizard 9.0")
+        Environment.SetEnvironmentVariable("WINAPI_LOG", log)
+        Try
+            Assert.Equal(0, Child("--update").ExitCode)
+            Assert.True(Eventually(Function() IO.File.ReadAllText(log).Contains("update installer stand-in for tornedex8.upd")), "the installer started")
+        Finally
+            Environment.SetEnvironmentVariable("WINAPI_LOG", Nothing)
+            IO.File.Delete(IO.Path.Combine(WebData, "ver8.txt"))
+        End Try
+    End Sub
+
     <Fact>
     Public Sub ProfileUpdateReplacesTheDatabaseAndRestarts()
         Dim folder As String = AppDomain.CurrentDomain.BaseDirectory
@@ -44,14 +75,9 @@ Public Class FetchTests
         Dim marker As String = IO.Path.Combine(folder, "restarted.txt")
         IO.File.Delete(marker)
         Try
-            Dim child As Process = Process.Start(New ProcessStartInfo("mono", """" & IO.Path.Combine(folder, "WirelessWizard.Tests.exe") & """ --profile-update") With {.UseShellExecute = False})
-            Assert.True(child.WaitForExit(60000))
+            Child("--profile-update")
             Assert.Equal("198.51.100.9" & vbCrLf & "FreshNet" & vbCrLf, IO.File.ReadAllText(database))
-            Dim waited As Integer = 0
-            Do While Not IO.File.Exists(marker) And waited < 100
-                Threading.Thread.Sleep(100) : waited += 1
-            Loop
-            Assert.True(IO.File.Exists(marker), "the program started again")
+            Assert.True(Eventually(Function() IO.File.Exists(marker)), "the program started again")
         Finally
             IO.File.WriteAllText(database, original)
             IO.File.Delete(IO.Path.Combine(WebData, "sync.php"))
