@@ -3,15 +3,17 @@
  * shell32, urlmon, wininet, winmm, user32, advapi32), for running under Mono where they do not
  * exist. Mono's dllmap sends each DLL name here. Plain but real: sockets start and clean up, Sleep
  * sleeps, inet_addr parses, memory and strings work on real memory, ICMP sends a real echo,
- * downloads are real, the registry keeps its values in a small file. What would open a page or
- * touch the desktop writes one line to stderr naming the call, and answers success. There is no
- * mixer.
+ * downloads are real, the registry keeps its values in a small file, iphlpapi lists this machine's
+ * adapters and names it. What would open a page or touch the desktop writes one line to stderr
+ * naming the call, and answers success. There is no mixer.
  */
 #define _GNU_SOURCE
 #include <arpa/inet.h>
 #include <dlfcn.h>
 #include <errno.h>
+#include <ifaddrs.h>
 #include <limits.h>
+#include <net/if.h>
 #include <netinet/in.h>
 #include <netinet/ip.h>
 #include <netinet/ip_icmp.h>
@@ -268,10 +270,69 @@ int IcmpSendEcho(int handle, int dest, const char *data, int size, int options, 
     return 0;
 }
 
-/* ---- iphlpapi: the declarations pass a single byte, so the buffer is always too small ---- */
+/* ---- iphlpapi: the records as the 32-bit declarations lay them out; the first byte of the caller's
+ * buffer is passed by reference. Adapters are the interfaces with an IPv4 address, loopback aside. ---- */
 #define ERROR_BUFFER_OVERFLOW 111
-int GetAdaptersInfo(unsigned char buffer, int *size) { (void)buffer; *size = 640; return ERROR_BUFFER_OVERFLOW; }
-int GetNetworkParams(unsigned char buffer, int *size) { (void)buffer; *size = 584; return ERROR_BUFFER_OVERFLOW; }
+#define ERROR_NO_DATA 232
+typedef struct { int32_t Next; char IpAddress[16], IpMask[16]; int32_t Context; } IP_ADDR_STRING_VB;
+typedef struct {
+    int32_t Next, ComboIndex; char AdapterName[260], Description[132]; int32_t AddressLength;
+    unsigned char Address[8]; int32_t Index, Type, DhcpEnabled, CurrentIpAddress;
+    IP_ADDR_STRING_VB IpAddressList, GatewayList, DhcpServer; int32_t HaveWins;
+    IP_ADDR_STRING_VB PrimaryWinsServer, SecondaryWinsServer; int32_t LeaseObtained, LeaseExpires;
+} IP_ADAPTER_INFO_VB;
+typedef struct {
+    char HostName[132], DomainName[132]; int32_t CurrentDnsServer; IP_ADDR_STRING_VB DnsServerList;
+    int32_t NodeType; char ScopeId[260]; int32_t EnableRouting, EnableProxy, EnableDns;
+} FIXED_INFO_VB;
+
+static int is_adapter(const struct ifaddrs *a)
+{
+    return a->ifa_addr && a->ifa_addr->sa_family == AF_INET && !(a->ifa_flags & IFF_LOOPBACK);
+}
+
+int GetAdaptersInfo(IP_ADAPTER_INFO_VB *buffer, int *size)
+{
+    struct ifaddrs *list, *a;
+    int count = 0;
+    if (getifaddrs(&list) != 0) return ERROR_NO_DATA;
+    for (a = list; a; a = a->ifa_next) count += is_adapter(a);
+    if (count == 0 || *size < count * (int)sizeof *buffer) {
+        freeifaddrs(list);
+        if (count == 0) return ERROR_NO_DATA;
+        *size = count * (int)sizeof *buffer;
+        return ERROR_BUFFER_OVERFLOW;
+    }
+    memset(buffer, 0, count * sizeof *buffer);
+    IP_ADAPTER_INFO_VB *info = buffer;
+    for (a = list; a; a = a->ifa_next) {
+        if (!is_adapter(a)) continue;
+        snprintf(info->AdapterName, sizeof info->AdapterName, "%s", a->ifa_name);
+        snprintf(info->Description, sizeof info->Description, "%s", a->ifa_name);
+        info->Index = info->ComboIndex = (int32_t)if_nametoindex(a->ifa_name);
+        info->Type = 6; /* MIB_IF_TYPE_ETHERNET */
+        inet_ntop(AF_INET, &((struct sockaddr_in *)a->ifa_addr)->sin_addr, info->IpAddressList.IpAddress, 16);
+        if (a->ifa_netmask) inet_ntop(AF_INET, &((struct sockaddr_in *)a->ifa_netmask)->sin_addr, info->IpAddressList.IpMask, 16);
+        /* Next holds the low 32 bits of the next record's address, as the declarations do. */
+        if (info > buffer) info[-1].Next = (int32_t)(uintptr_t)info;
+        info++;
+    }
+    freeifaddrs(list);
+    return 0;
+}
+
+int GetNetworkParams(FIXED_INFO_VB *buffer, int *size)
+{
+    if (*size < (int)sizeof *buffer) {
+        *size = (int)sizeof *buffer;
+        return ERROR_BUFFER_OVERFLOW;
+    }
+    memset(buffer, 0, sizeof *buffer);
+    gethostname(buffer->HostName, sizeof buffer->HostName - 1);
+    if (getdomainname(buffer->DomainName, sizeof buffer->DomainName - 1) != 0 || !strcmp(buffer->DomainName, "(none)"))
+        buffer->DomainName[0] = 0;
+    return 0;
+}
 
 /* ---- shell32, user32, wininet, winmm: reported, not performed ---- */
 typedef struct { int32_t cbSize, hWnd, uID, uFlags, uCallbackMessage, hIcon; char szTip[64]; } NOTIFYICONDATA_VB;

@@ -35,13 +35,22 @@ Public Class LibraryTests
     End Sub
 
     <Fact>
-    Public Sub SystemFolderHoldsNetshAndAdaptersAskForABiggerBuffer()
+    Public Sub SystemFolderHoldsNetshAndAdaptersFillTheBufferTheyAskFor()
         Dim folder As String = New String(Chr(0), 512)
         Dim length As Integer = kernel32.GetSystemDirectoryB(folder, 512)
         Assert.True(IO.File.Exists(IO.Path.Combine(Left(folder, length), "netsh.exe")))
         Dim size As Integer
         Assert.Equal(111, iphlpapi.GetAdaptersInfo(0, size))
-        Assert.True(size > 0)
+        ' The second call gets a buffer of that size, by its first byte.
+        Dim adapters(size - 1) As Byte
+        Assert.Equal(0, iphlpapi.GetAdaptersInfo(adapters(0), size))
+        Dim adapterName As String = Text.Encoding.ASCII.GetString(adapters, 8, 260).Split(Chr(0))(0)
+        Assert.Contains(adapterName, Net.NetworkInformation.NetworkInterface.GetAllNetworkInterfaces().Select(Function(adapter) adapter.Name))
+        size = 0
+        Assert.Equal(111, iphlpapi.GetNetworkParams(0, size))
+        Dim params(size - 1) As Byte
+        Assert.Equal(0, iphlpapi.GetNetworkParams(params(0), size))
+        Assert.Equal(Net.Dns.GetHostName(), Text.Encoding.ASCII.GetString(params, 0, 132).Split(Chr(0))(0))
     End Sub
 
     <Fact>

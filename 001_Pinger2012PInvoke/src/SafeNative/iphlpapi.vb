@@ -5,10 +5,10 @@ Public Module iphlpapi
     ''' <summary>
     ''' A result of zero means the buffer was filled.
     ''' </summary>
-    Public Function GetAdaptersInfo(ByVal pTcpTable As Byte, ByRef pdwSize As Integer) As Integer
+    Public Function GetAdaptersInfo(ByRef pTcpTable As Byte, ByRef pdwSize As Integer) As Integer
         Return UnsafeNative.iphlpapi.GetAdaptersInfo(pTcpTable, pdwSize)
     End Function
-    Public Function GetNetworkParams(ByVal pFixedInfo As Byte, ByRef pOutBufLen As Integer) As Integer
+    Public Function GetNetworkParams(ByRef pFixedInfo As Byte, ByRef pOutBufLen As Integer) As Integer
         Return UnsafeNative.iphlpapi.GetNetworkParams(pFixedInfo, pOutBufLen)
     End Function
 End Module
