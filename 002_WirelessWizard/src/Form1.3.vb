@@ -236,7 +236,6 @@ Partial Friend Class Form1
 
         End If
 
-        Combo1.SelectedIndex = 3
         JumpToTray()
     End Sub
     Private Sub Form1_Shown(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Shown

@@ -25,10 +25,10 @@ Partial Class Form1
         If DownloadFile(PublicIPurl, PublicIP) = True Then
             fNum = FreeFile()
             FileOpen(fNum, PublicIP, OpenMode.Input)
-            s = LineInput(fNum)
-            ' Drops the last character of the first line. The line must hold at least one
-            ' character, or the length passed to Mid is -1.
-            recentpublic = Mid(s, 1, s.Length - 1)
+            s = If(EOF(fNum), "", LineInput(fNum))
+            ' Drops the last character of the first line. An empty file or line gives "", which
+            ' keeps the previous values below.
+            recentpublic = Mid(s, 1, Math.Max(s.Length - 1, 0))
             FileClose(fNum)
         Else
             ' Waits two seconds before trying the fallback address, giving a briefly dropped
@@ -38,8 +38,8 @@ Partial Class Form1
             If DownloadFile(PublicIPurl, PublicIP) = True Then
                 fNum = FreeFile()
                 FileOpen(fNum, PublicIP, OpenMode.Input)
-                s = LineInput(fNum)
-                recentpublic = Mid(s, 1, s.Length - 1)
+                s = If(EOF(fNum), "", LineInput(fNum))
+                recentpublic = Mid(s, 1, Math.Max(s.Length - 1, 0))
                 FileClose(fNum)
             End If
         End If
@@ -115,7 +115,7 @@ Partial Class Form1
                         LocalSrchTxt = cityState(1) & ", " & cityState(0)
                         USonly = False
                         If (cityState(0).Length = 2) Then
-                            USonly = False
+                            USonly = True
                         End If
                     End If
 

@@ -275,8 +275,9 @@ Partial Friend Class Form1
                 End If
 
                 Formtest.MakeABeep()
-                'record a sample for ranking
+                'record a sample for ranking; a reply slower than 400 ms counts as 0, like a lost one
                 x = 255 - Icmp_Echo_Reply.Roundtriptime * 255 / 400
+                If x < 0 Then x = 0
             Else
                 ' A failed ping retries after one second and counts as a zero sample, which drags
                 ' the average down.

@@ -52,6 +52,7 @@ Friend Class frmNetRank
         sentcount = 0
         jitter = 0
         jittprev = 0
+        pingcurr = 5000
         partrank(0).Text = ""
         partrank(1).Text = ""
         partrank(2).Text = ""
@@ -102,8 +103,8 @@ Friend Class frmNetRank
 	
     Private Sub frmNetRank_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
         On Error Resume Next
-        ' Form1's automatic ping timer stays off while this form runs. donehot_Click turns it back
-        ' on.
+        ' Form1's automatic ping timer stays off while this form runs. Closing it, by donehot_Click
+        ' or the window's close button, turns it back on.
         Form1.DefInstance.tmrAutoping.Enabled = False
         Me.BackColor = Color1
         bndwLbl.BackColor = Color1
@@ -181,7 +182,7 @@ Friend Class frmNetRank
                 latres.Text = Int(Val(avgtime.Text)) & "ms"
                 jittres.Text = "Running..."
                 ' Scored once, at testcount 110, from the running average of answered pings.
-                Select Case Val(avgtime.Text)
+                Select Case Int(Val(avgtime.Text))
                     Case 0 To 2
                         lev = 15
                     Case 3 To 5
@@ -449,8 +450,9 @@ Friend Class frmNetRank
                 End If
 
                 ' Ping rank: 0 ms gives 255, 100 ms gives 191 and 400 ms gives 0. Longer replies
-                ' go negative.
+                ' also give 0.
                 rank = 255 - (((Res.Roundtriptime * 255) / 400))
+                If rank < 0 Then rank = 0
             Else
                 tmrPing.Interval = 2100
                 tmrPing.Enabled = True
@@ -473,7 +475,7 @@ Friend Class frmNetRank
     End Sub
     Private Function AddPing(ByRef rank As Integer) As Integer
         Dim r As Integer
-        Dim i As Integer
+        Static i As Integer
 
         If (i = 0) Then
             For r = 1 To PING_HIST_SAMPLESIZE
@@ -503,6 +505,7 @@ Friend Class frmNetRank
     End Sub
 
     Private Sub frmNetRank_Closed(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Closed
+        Form1.DefInstance.tmrAutoping.Enabled = True
     End Sub
     Private Sub DWNLComplete()
         Dim rkb As Double
@@ -560,9 +563,14 @@ Friend Class frmNetRank
         progressLbl.Text = "Now Testing:  1/5 Bandwidth (Progress " & Math.Floor(CDec(ProgressBar1.Value)) & "%)"
         progressLbl.Refresh()
     End Sub
+    Private Sub WC_DownloadFileCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.AsyncCompletedEventArgs) Handles WC.DownloadFileCompleted
+        ' A failed download leaves the bandwidth not tested and goes on to the ping stages.
+        If e.Error IsNot Nothing Then tmrEnde.Enabled = True
+    End Sub
     Private Sub tmrEnde_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tmrEnde.Tick
         tmrEnde.Enabled = False
-        DWNLComplete()
+        ' s2 is later than s1 only when this run's download reached 100%.
+        If s2 > s1 Then DWNLComplete()
         If (bndwLbl.Text = "Running...") Then
             bndwLbl.Text = "Not tested"
         End If

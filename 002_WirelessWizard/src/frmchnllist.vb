@@ -229,10 +229,10 @@ Friend Class frmchnllist
 			For i As Integer = 1 To larr.GetUpperBound(0)
 				If larr(i).IndexOf("BSSID 1") >= 0 Then
 					ssid = larr(i - 1).Trim
-					' The IIf test is always False, so index is the position after the last ": "
-					' and Mid starts just past it: "Name : abc" gives "abc". Without ": " only the
-					' first character is dropped, and an SSID containing ": " keeps only its tail.
-					index = IIf((ssid = "" And False), 0, ssid.LastIndexOf(": ") + 1)
+					' The IIf test is always False, so index is the position after the first ": "
+					' and Mid starts just past it: "Name : abc" gives "abc", and an SSID containing
+					' ": " is kept whole. Without ": " only the first character is dropped.
+					index = IIf((ssid = "" And False), 0, ssid.IndexOf(": ") + 1)
 					ssid = Mid(ssid, index + 2)
 					
 					sn = larr(i).Trim
@@ -254,8 +254,8 @@ Friend Class frmchnllist
 					' gives -95, which matches the axis labels.
 					rssiV = -95 + (0.6 * Val(rssi)) ' this is to convert the "quality" percentage number provided by netsh to require -95dBm = zero, and -50dmb = 100% hence, we read -45dbm for 100% quality  per microsoft tech, 50% = -70dBm
 					
-					' Rows are cleared only once a network is parsed, so a scan that finds none
-					' leaves the old rows.
+					' Rows are cleared once a network is parsed; a scan that finds none clears them
+					' after the loop.
 					If CE = 1 Then
 						ListView1.Items.Clear()
 						CE = 0 ' first time to clear items in the listview
@@ -269,17 +269,18 @@ Friend Class frmchnllist
 						ListView1.Items(CInt(n + 1) - 1).SubItems.Add(chl)
                         ListView1.Items.Item(CInt(n + 1) - 1).SubItems.Add(CStr(rssiV) & "dBm")
                         
+						' Labelssid still holds the previous scan here, so a network the user hid
+						' stays unchecked after a refresh. It is read before Checked is set, because
+						' setting it raises ItemCheck, which shows row n's curve and label.
+						Dim hidden As Boolean = False
+						For k As Double = 0 To 19
+							If Labelssid(k).Text = ssid And Not Labelssid(k).Visible Then hidden = True 'exclude the checked option for SSDIs which are currently invisible.
+						Next k
+						
 						'only add checkzero for the first 20 networks.  any more than 20 networks at any given single channel isn't efficiently handled by the system
 						If n < 20 Then
-							ListView1.Items.Item(CInt(n + 1) - 1).Checked = True
+							ListView1.Items.Item(CInt(n + 1) - 1).Checked = Not hidden
 						End If
-						
-						For k As Double = 0 To 19
-							
-							' Labelssid still holds the previous scan here, so a network the user
-							' hid stays unchecked after a refresh.
-							If Labelssid(k).Text = ssid And Not Labelssid(k).Visible Then ListView1.Items.Item(CInt(n + 1) - 1).Checked = False 'exclude the checked option for SSDIs which are currently invisible.
-						Next k
 						
 						' The +10 offset keeps channel minus 2 inside parV, so channels 1, 6 and
 						' 11 sit at 11, 16 and 21. Quality 80 on channel 6 adds 80 to parV(16), 56
@@ -324,6 +325,14 @@ Friend Class frmchnllist
                 End If
 			Next i
 		End If
+		' Rows, curves and labels left from an earlier scan that found more networks go. An
+		' emptied label no longer marks its network as hidden by the user.
+		If n = 0 Then ListView1.Items.Clear()
+		For k As Integer = n To 19
+			parab(k).Visible = False
+			Labelssid(k).Visible = False
+			Labelssid(k).Text = ""
+		Next k
 		' to check for best channel
 		If parV(16) <= parV(11) And parV(16) <= parV(21) Then Label7.Text = "Your best channel = 6"
 		' The tests run in turn and a later match overwrites an earlier one, so ties favour 11,

@@ -42,7 +42,7 @@ Public Class modMixer
 		<System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.ByValTStr, SizeConst:=MIXER_LONG_NAME_CHARS)> Dim szName As String
 		Dim lMinimum As Integer
 		Dim lMaximum As Integer
-		<System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.U4)> Dim reserved As Integer
+		<System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.ByValArray, SizeConst:=10)> Dim reserved() As Integer
 	End Structure
 	
     <System.Runtime.InteropServices.StructLayout(System.Runtime.InteropServices.LayoutKind.Sequential, CharSet:=System.Runtime.InteropServices.CharSet.Ansi)> Public Structure MIXERCONTROLDETAILS
@@ -260,8 +260,8 @@ Public Class modMixer
 			'initialize mxc and vCurrentVol so we don't get vb assignment
 			'before initialization errors
 			mxc = Nothing
-			' -1 is what callers see when the line lookup fails, because the function returns
-			' before any detail is read.
+			' -1 is what callers see when the line or control lookup fails, because the function
+			' returns before any detail is read.
 			vCurrentVol = -1
 			
 			
@@ -295,6 +295,9 @@ Public Class modMixer
 				Else
 					retval = False
 				End If
+				Runtime.InteropServices.Marshal.FreeCoTaskMem(mxlc.pamxctrl)
+				' Without the control there is no detail to read, and vCurrentVol stays -1.
+				If Not retval Then Return False
 				
 				' Details for volume control
 				Dim mxcdtruct As Integer = Marshal.SizeOf(GetType(MIXERCONTROLDETAILS))
@@ -312,6 +315,7 @@ Public Class modMixer
 				vUnsigned = CType(System.Runtime.InteropServices.Marshal.PtrToStructure(mxcd.paDetails, GetType(MIXERCONTROLDETAILS_UNSIGNED)), MIXERCONTROLDETAILS_UNSIGNED)
 				' This is the raw control value in device units; no 0–100 scaling is applied here.
 				vCurrentVol = vUnsigned.dwValue
+				Runtime.InteropServices.Marshal.FreeCoTaskMem(mxcd.paDetails)
 				Return retval
 			Else
 				' error
@@ -339,6 +343,7 @@ Public Class modMixer
 		System.Runtime.InteropServices.Marshal.StructureToPtr(vUnsigned, mxcd.paDetails, False)
 		
 		hr = mixerSetControlDetails(hmixer, mxcd, MIXER_SETCONTROLDETAILSF_VALUE)
+		Runtime.InteropServices.Marshal.FreeCoTaskMem(mxcd.paDetails)
 		If hr = MMSYSERR_NOERROR Then
 			Return True
 		Else
@@ -376,7 +381,11 @@ Public Class modMixer
 		mixerOpen(hMixer, 0, 0, 0, 0)
 		
 		Dim vCurrentVol As Integer
-		GetVolumeControl(hMixer, 4,  MIXERCONTROL_CONTROLTYPE_VOLUME, mxc, vCurrentVol)
+		' Without the speaker volume control there is nothing to set, and control ID 0 is left alone.
+		If Not GetVolumeControl(hMixer, 4,  MIXERCONTROL_CONTROLTYPE_VOLUME, mxc, vCurrentVol) Then
+			mixerClose(hMixer)
+			Throw New System.Exception("Cannot Set Volume")
+		End If
 		
 		' Here the volume is in raw device units, so clamping is to the control's own range rather
 		' than to 0–100.
@@ -389,14 +398,13 @@ Public Class modMixer
 		SetVolumeControl(hMixer, mxc, vVolume)
 
 		GetVolumeControl(hMixer, 4, MIXERCONTROL_CONTROLTYPE_VOLUME, mxc, vCurrentVol)
+		mixerClose(hMixer)
 		
 		' The read-back is compared with the clamped value, so an out-of-range request alone does
 		' not throw. A device that stores a different value does make it throw.
 		If vVolume <> vCurrentVol Then
 			Throw New System.Exception("Cannot Set Volume")
 		End If
-
-		mixerClose(hMixer)
 	End Sub
 	
 	'------------------------------------------------------------------------------------------------
@@ -576,8 +584,9 @@ Public Class modMixer
 		Else
 			
 			' A nonzero return from mixerOpen is an error code; OpenMixer then returns 0 and reads
-			' no table entries. The handle is shared, so opening another mixer replaces the one
-			' held here.
+			' no table entries. The handle is shared, so a mixer still held here is closed before
+			' another is opened.
+			If hMixerHandle <> 0 Then mixerClose(hMixerHandle)
 			vRet = mixerOpen(hMixerHandle, MixerNumber, 0, 0, 0)
 			If vRet Then
 				Exit Function

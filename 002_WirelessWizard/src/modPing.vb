@@ -88,15 +88,16 @@ L0:
 
         Catch ex As Exception
             Dim MyDocsPath As String = Environment.GetFolderPath(Environment.SpecialFolder.Personal)
-            ' The log goes next to the executable. AppendAllText creates the file if it is
-            ' missing.
-            System.IO.File.AppendAllText(My.Application.Info.DirectoryPath & Convert.ToString("\wirelesswizard.log"), Convert.ToString((DateTime.Now.ToString() & " PingS Error occurred: " & ex.Message) + Environment.NewLine))
+            ' The log goes to the user's documents folder, which the user can write to, unlike an
+            ' install folder. AppendAllText creates the file if it is missing.
+            System.IO.File.AppendAllText(MyDocsPath & Convert.ToString("\wirelesswizard.log"), Convert.ToString((DateTime.Now.ToString() & " PingS Error occurred: " & ex.Message) + Environment.NewLine))
             ' Any exception is reported as a timeout, and the round-trip time is set to the full
             ' timeout. Callers cannot tell a thrown error from a real timeout.
             lRet = IP_REQ_TIMED_OUT
             ECHO.Datasize = 32
             ECHO.Roundtriptime = PING_TIMEOUT
         End Try
+        oPing.Dispose()
 
         PingS = lRet
 
@@ -124,11 +125,12 @@ L0:
 
         Catch ex As Exception
             Dim MyDocsPath As String = Environment.GetFolderPath(Environment.SpecialFolder.Personal)
-            System.IO.File.AppendAllText(My.Application.Info.DirectoryPath & Convert.ToString("\wirelesswizard.log"), Convert.ToString((DateTime.Now.ToString() & " PingL Error occurred: " & ex.Message) + Environment.NewLine))
+            System.IO.File.AppendAllText(MyDocsPath & Convert.ToString("\wirelesswizard.log"), Convert.ToString((DateTime.Now.ToString() & " PingL Error occurred: " & ex.Message) + Environment.NewLine))
             lRet = IP_REQ_TIMED_OUT
             ECHO.Datasize = 32
             ECHO.Roundtriptime = PINGL_TIMEOUT
         End Try
+        oPing.Dispose()
         PingL = lRet
 
     End Function

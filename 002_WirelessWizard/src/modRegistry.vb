@@ -152,7 +152,7 @@ Module modRegistry
     End Function
     Public Function SetHKCURegistryInfo(ByRef regPath As String, _
                                         ByRef kPath As String, _
-                                        ByRef sNewValue As String) As String
+                                        ByVal sNewValue As String) As String
         Dim hSubKey As Integer
         Dim dwDataType As Integer
         Dim lResult As Integer

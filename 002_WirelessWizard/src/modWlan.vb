@@ -28,7 +28,7 @@ Module modWlan
 
         Dim item As Object
         Dim RSSI As Object
-        Dim readdBm As Byte
+        Dim readdBm As Integer
 
         percsig = 0
 
@@ -207,10 +207,10 @@ Module modWlan
             i = i.Trim()
 
             ' The first branch of IIf is never taken, so this is always the 1-based position of
-            ' the last ": ", or 0 when there is none. For example, "State : connected" gives 7,
-            ' and Mid$ from 9 returns "connected". Requiring more than 1 skips lines with nothing
-            ' before the colon.
-            statePosition = IIf(i = "" And 0 = 1, 0, i.LastIndexOf(": ") + 1)
+            ' the first ": ", or 0 when there is none, so a name holding ": " is kept whole. For
+            ' example, "State : connected" gives 7, and Mid$ from 9 returns "connected". Requiring
+            ' more than 1 skips lines with nothing before the colon.
+            statePosition = IIf(i = "" And 0 = 1, 0, i.IndexOf(": ") + 1)
 
             If statePosition > 1 Then
                 ' A STATE line begins a new interface block and clears what was collected for the
@@ -728,7 +728,7 @@ NoNetsh:
         Dim BytesSSID As New System.Text.StringBuilder
         Dim SSID() As Integer
         Dim chnlArray() As Integer
-        Dim Rssi As Byte
+        Dim Rssi As Integer
         Dim ChnlAP As Integer
         Dim ChnlCh As Integer
         Dim PercentSignal As Integer
@@ -751,9 +751,9 @@ NoNetsh:
                 Rssi = Byte_node.Ndis80211Rssi
 
                 BytesSSID = New System.Text.StringBuilder("")
-                ' A fixed 32 elements are read and only values above 13 are kept, so zero padding
-                ' and other low control values are dropped.
-                For j As Integer = 0 To 31
+                ' Elements 0 to 3 hold the length, so the 32 name elements 4 to 35 are read and only
+                ' values above 13 are kept, so zero padding and other low control values are dropped.
+                For j As Integer = 4 To 35
                     If (SSID(j) > 13) Then BytesSSID.Append(Chr(SSID(j)).ToString)
                 Next
 
@@ -767,7 +767,7 @@ NoNetsh:
                 BytesBSSID = New System.Text.StringBuilder(BytesBSSID.ToString.ToUpper)
 
                 ' This table runs to 14 entries, while ChnlAP above stops at 11.
-                chnlArray = New Integer() {2412000, 2417000, 2422000, 2427000, 2432000, 2437000, 2442000, 2447000, 2452000, 2457000, 2462000, 2467000, 2472000, 2477000}
+                chnlArray = New Integer() {2412000, 2417000, 2422000, 2427000, 2432000, 2437000, 2442000, 2447000, 2452000, 2457000, 2462000, 2467000, 2472000, 2484000}
                 ChnlCh = 0
 
                 For iChn As Integer = 0 To chnlArray.GetUpperBound(0)

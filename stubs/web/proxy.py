@@ -3,7 +3,8 @@
 
 An HTTP proxy (the program's WebClient and URLDownloadToFile follow http_proxy) that answers
 every URL the code asks for from its own data and the request, and never goes out:
-  .../publicip.php          the caller's address, in the line format TestNewNetwork reads
+  .../publicip.php          the caller's address, in the line format TestNewNetwork reads (or a
+                            publicip.php in WEB_DATA)
   .../ver8.txt              the version line (data/ver8.txt)
   .../tornedex8.upd         the update installer: the build of stubs/UpdateInstaller, its stand-in
   .../sync.php              the network profile database (data/sync.php)
@@ -110,7 +111,7 @@ class Handler(http.server.BaseHTTPRequestHandler):
 
     def answer(self, host, name, query):
         if name == "publicip.php":
-            return (self.client_address[0] + " \r\n").encode()
+            return data_file(name) or (self.client_address[0] + " \r\n").encode()
         if name == "uc" and query.get("export") == ["download"]:
             return bytes(i % 251 for i in range(SPEED_FILE_SIZE))
         if name == "tornedex8.upd" and os.path.isfile(UPDATE_INSTALLER):

@@ -18,6 +18,22 @@ Public Class FetchTests
         Assert.Equal("US - CA, Anytown", window.Citylbl.Text)
         Assert.Equal("192.168.7.1", MainGateway)
         Assert.Equal("Network added by ann (1)", window.AddedBy.Text)
+        Assert.False(USonly)
+        ' An entry matched by its first nine characters alone, in a two-letter place.
+        pipfile(7) = "127.0.0.10"
+        pipfile(10) = "NY, US"
+        window.TestNewNetwork()
+        Assert.Equal("US, NY", window.Citylbl.Text)
+        Assert.True(USonly)
+        ' An address file with an empty first line keeps what was found before.
+        IO.File.WriteAllText(IO.Path.Combine(WebData, "publicip.php"), vbCrLf)
+        Try
+            window.TestNewNetwork()
+        Finally
+            IO.File.Delete(IO.Path.Combine(WebData, "publicip.php"))
+        End Try
+        Assert.Equal("127.0.0.1", MainPublicIp)
+        Assert.Equal("Network: TestNet", window.netnameLbl.Text)
         LoadPublicDb()
     End Sub
 
@@ -43,10 +59,11 @@ Public Class FetchTests
         Return started
     End Function
 
-    ''' <summary>Whether the check holds within ten seconds, for what the ended child started.</summary>
+    ''' <summary>Whether the check holds within ten seconds, for what the ended child or a form's timers started.</summary>
     Private Shared Function Eventually(check As Func(Of Boolean)) As Boolean
         For waited As Integer = 1 To 100
             If check() Then Return True
+            Application.DoEvents()
             Threading.Thread.Sleep(100)
         Next
         Return check()
@@ -94,7 +111,7 @@ Public Class FetchTests
         CallPrivate(rank, "DWNLComplete")
         Assert.Equal("31628kbps", rank.bndwLbl.Text)
         Assert.Equal("30/50", rank.partrank(0).Text)
-        rank.avgtime.Text = "20"
+        rank.avgtime.Text = "25.5"
         rank.jittpack.Text = "3"
         rank.misspack.Text = "0.5"
         SetField(rank, "testcount", 105)
@@ -111,5 +128,34 @@ Public Class FetchTests
         Dim scores As String = IO.File.ReadAllText(IO.Path.Combine(Environment.GetEnvironmentVariable("HOME"), "web", "scores.txt"))
         Assert.Contains("score=" & (62 + security), scores)
         rank.Close()
+    End Sub
+
+    <Fact>
+    Public Sub NetRankGoesOnPastAFailedDownloadAndAPingErrorAndClosingResumesAutoping()
+        MainWindow()
+        Dim rank As frmNetRank = frmNetRank.DefInstance
+        rank.tmrStart.Enabled = False
+        rank.Show()
+        Assert.False(Form1.DefInstance.tmrAutoping.Enabled)
+        ' Folders stand where the speed file and the log would be written.
+        Dim speedFile As String = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "speed.jpg")
+        Dim log As String = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "wirelesswizard.log")
+        IO.Directory.CreateDirectory(speedFile)
+        IO.Directory.CreateDirectory(log)
+        Try
+            CallPrivate(rank, "starthot_Click", rank.starthot, EventArgs.Empty)
+            Assert.True(Eventually(Function() rank.tmrPing.Enabled), "the ping stages started")
+            rank.tmrPing.Enabled = False
+            Assert.Equal("Not tested", rank.bndwLbl.Text)
+            Assert.Equal("", rank.partrank(0).Text)
+            rank.Text1.Text = "unanswered.invalid"
+            CallPrivate(rank, "SendAPing")
+            Assert.Equal("ip req timed out", rank.Text3(0).Text)
+        Finally
+            IO.Directory.Delete(speedFile)
+            IO.Directory.Delete(log)
+        End Try
+        rank.Close()
+        Assert.True(Form1.DefInstance.tmrAutoping.Enabled)
     End Sub
 End Class

@@ -11,7 +11,8 @@ Public Class Form1Tests
         Assert.StartsWith("Provider: ", window.Provider.Text)
         Assert.StartsWith("  Current status:", window.nstatus.Text)
         Assert.Equal(11, window.Combo1.Items.Count)
-        Assert.Equal("www.google.co.uk", window.Combo1.Text)
+        ' In the isolated namespace there is a gateway, and the list shows it as the target.
+        Assert.Equal("gateway", window.Combo1.Text)
         Assert.True(PublicData > 0, "publicdb.ini is read at the start")
         Assert.Equal(PublicData + 1, pipi)
     End Sub
@@ -38,9 +39,16 @@ Public Class Form1Tests
         Assert.Equal("100%", window.lblRank.Text)
         Assert.Equal(Color.Lime, window.lblRank.BackColor)
         window.Tadresa.Text = "unanswered.invalid"
-        For i As Integer = 1 To 6
-            CallPrivate(window, "SendTPing")
-        Next
+        ' The error of each miss is logged outside the program's folder, which may be read-only.
+        Dim blocked As String = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "wirelesswizard.log")
+        IO.Directory.CreateDirectory(blocked)
+        Try
+            For i As Integer = 1 To 6
+                CallPrivate(window, "SendTPing")
+            Next
+        Finally
+            IO.Directory.Delete(blocked)
+        End Try
         Assert.Equal("74%", window.lblRank.Text)
         Assert.Equal(Color.Yellow, window.lblRank.BackColor)
         CallPrivate(window, "SendTPing")

@@ -82,11 +82,26 @@ Public Class TestAndFixTests
             "SSID 1 : CafeNet" & vbCrLf & "    BSSID 1 : 00:11:22:33:44:66" & vbCrLf & "         Signal : 90%" & vbCrLf & "         Channel : 1" & vbCrLf &
             "SSID 2 : HarborNet" & vbCrLf & "    BSSID 1 : 00:11:22:33:44:77" & vbCrLf & "         Signal : 40%" & vbCrLf & "         Channel : 11" & vbCrLf))
         Dim scan As frmchnllist = frmchnllist.DefInstance
+        scan.Show()
         scan.LoadChan()
-        Environment.SetEnvironmentVariable("NETSH_DATA", Nothing)
         Assert.Equal(2, scan.ListView1.Items.Count)
         Assert.Equal("HarborNet", scan.ListView1.Items(1).SubItems(1).Text)
         Assert.Equal("Your best channel = 6", scan.Label7.Text)
+        ' A network the user hides stays hidden when the scan is refreshed.
+        scan.ListView1.Items(0).Checked = False
+        scan.LoadChan()
+        Assert.False(scan.ListView1.Items(0).Checked)
+        Assert.False(scan.Labelssid(0).Visible)
+        ' A refresh that finds fewer networks, or none, leaves nothing of the others.
+        Environment.SetEnvironmentVariable("NETSH_DATA", TestData.Netsh(
+            "SSID 1 : CafeNet" & vbCrLf & "    BSSID 1 : 00:11:22:33:44:66" & vbCrLf & "         Signal : 90%" & vbCrLf & "         Channel : 1" & vbCrLf))
+        scan.LoadChan()
+        Assert.Equal(1, scan.ListView1.Items.Count)
+        Assert.False(scan.Labelssid(1).Visible)
+        Environment.SetEnvironmentVariable("NETSH_DATA", TestData.Netsh(""))
+        scan.LoadChan()
+        Environment.SetEnvironmentVariable("NETSH_DATA", Nothing)
+        Assert.Equal(0, scan.ListView1.Items.Count)
         scan.Close()
     End Sub
 
