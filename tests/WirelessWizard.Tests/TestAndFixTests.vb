@@ -82,8 +82,8 @@ Public Class TestAndFixTests
             "SSID 1 : CafeNet" & vbCrLf & "    BSSID 1 : 00:11:22:33:44:66" & vbCrLf & "         Signal : 90%" & vbCrLf & "         Channel : 1" & vbCrLf &
             "SSID 2 : HarborNet" & vbCrLf & "    BSSID 1 : 00:11:22:33:44:77" & vbCrLf & "         Signal : 40%" & vbCrLf & "         Channel : 11" & vbCrLf))
         Dim scan As frmchnllist = frmchnllist.DefInstance
+        ' Showing the form scans once, as its Load does.
         scan.Show()
-        scan.LoadChan()
         Assert.Equal(2, scan.ListView1.Items.Count)
         Assert.Equal("HarborNet", scan.ListView1.Items(1).SubItems(1).Text)
         Assert.Equal("Your best channel = 6", scan.Label7.Text)
