@@ -5,8 +5,8 @@ Public Module iphlpapi
     ''' <summary>
     ''' A result of zero means the buffer was filled.
     ''' </summary>
-    Public Function GetAdaptersInfo(ByRef pTcpTable As Byte, ByRef pdwSize As Integer) As Integer
-        Return UnsafeNative.iphlpapi.GetAdaptersInfo(pTcpTable, pdwSize)
+    Public Function GetAdaptersInfo(ByRef pAdapterInfo As Byte, ByRef pdwSize As Integer) As Integer
+        Return UnsafeNative.iphlpapi.GetAdaptersInfo(pAdapterInfo, pdwSize)
     End Function
     Public Function GetNetworkParams(ByRef pFixedInfo As Byte, ByRef pOutBufLen As Integer) As Integer
         Return UnsafeNative.iphlpapi.GetNetworkParams(pFixedInfo, pOutBufLen)

@@ -20,8 +20,8 @@ Public Module Structures
         Dim Wmaxudpdg As Integer
         Dim Dwvendorinfo As Integer
         'Maximum lengths of the text fields in the WSADATA structure
-        Private Shared Property MAX_WSADescription As Integer = 256
-        Private Shared Property MAX_WSASYSStatus As Integer = 128
+        Private Const MAX_WSADescription As Integer = 256
+        Private Const MAX_WSASYSStatus As Integer = 128
 
         ''' <summary>
         ''' The init flag is ignored and both paths allocate fresh buffers. New Byte(256) has upper
