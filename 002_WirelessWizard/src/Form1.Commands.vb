@@ -18,7 +18,7 @@ Partial Friend Class Form1
         If stat.BackColor.Equals(System.Drawing.Color.White) = True Then
             Exit Sub
         End If
-        shell32.ShellExecute(Me.Handle.ToInt32, "open", MainSignIn, Nothing, Nothing, 1)
+        shell32.ShellExecute(Me.Handle.ToInt32, "open", MainSignIn, Nothing, Nothing, ShowCommands.SW_SHOWNORMAL)
     End Sub
 	
 	Private Sub tstnow_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles tstnow.Click
@@ -130,7 +130,7 @@ Partial Friend Class Form1
 	End Sub
 	
 	Private Sub AdImg_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AdImg.Click
-		shell32.ShellExecute(Me.Handle.ToInt32, "open", BannUrl, Nothing, Nothing, 1)
+		shell32.ShellExecute(Me.Handle.ToInt32, "open", BannUrl, Nothing, Nothing, ShowCommands.SW_SHOWNORMAL)
 	End Sub
 	
 	Private Sub tray_MouseClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles tray.MouseClick
@@ -144,7 +144,7 @@ Partial Friend Class Form1
 	End Sub
 	
 	Private Sub SpeedtestLink_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles SpeedtestLink.LinkClicked
-        Shell32.ShellExecute(Me.Handle.ToInt32, "open", "http://www.syberex.com/portal/wizlinks.php?q=speed", Nothing, Nothing, 1)
+        Shell32.ShellExecute(Me.Handle.ToInt32, "open", "http://www.syberex.com/portal/wizlinks.php?q=speed", Nothing, Nothing, ShowCommands.SW_SHOWNORMAL)
 	End Sub
 	
 	Private Sub testfixlbl_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles testfixlbl.Click
@@ -231,20 +231,20 @@ Partial Friend Class Form1
     'send ping test
     Private Sub SendTPing()
 
-        Dim Icmp_Echo_Reply As Icmp_Echo_Reply
+        Dim echo As Icmp_Echo_Reply
         Dim i As Integer
         Dim Ping As Integer
         Dim x As Integer
-        Icmp_Echo_Reply = Icmp_Echo_Reply.CreateInstance
+        echo = Icmp_Echo_Reply.CreateInstance
         If SocketsInitialize() = True Then
-            Ping = PingS(Tadresa.Text, PingCmdSize, Icmp_Echo_Reply)
+            Ping = PingS(Tadresa.Text, PingCmdSize, echo)
             If Ping = 0 Then
                 'handle timeout and decreasing speed
                 If pingcurr = 5000 Then
-                    pingcurr = Icmp_Echo_Reply.Roundtriptime
+                    pingcurr = echo.Roundtriptime
                 End If
                 pingprev = pingcurr
-                pingcurr = Icmp_Echo_Reply.Roundtriptime
+                pingcurr = echo.Roundtriptime
 
                 ' Shifts MinuteChart one slot toward index 0 so the newest time always sits at
                 ' 100. Slots 0 to 100 must exist.
@@ -255,10 +255,10 @@ Partial Friend Class Form1
                 UpdateMinuteChart()
 
                 ''set next ping attempt to 2 times actual ping output '
-                If Icmp_Echo_Reply.Roundtriptime * 2 = 0 Then
+                If echo.Roundtriptime * 2 = 0 Then
                     tmrPing.Enabled = False
                 Else
-                    tmrPing.Interval = Icmp_Echo_Reply.Roundtriptime * 2
+                    tmrPing.Interval = echo.Roundtriptime * 2
                     tmrPing.Enabled = True
                 End If
 
@@ -276,7 +276,7 @@ Partial Friend Class Form1
 
                 Formtest.MakeABeep()
                 'record a sample for ranking; a reply slower than 400 ms counts as 0, like a lost one
-                x = 255 - Icmp_Echo_Reply.Roundtriptime * 255 / 400
+                x = 255 - echo.Roundtriptime * 255 / 400
                 If x < 0 Then x = 0
             Else
                 ' A failed ping retries after one second and counts as a zero sample, which drags
@@ -319,17 +319,16 @@ Partial Friend Class Form1
     End Sub
 	
 	
-	Public Sub Checkgatewayo()
-		' This local shadows the Tadresa text box, so the box is reached only through Me.
-		Dim Tadresa As String
-		Tadresa = ""
-		Me.Tadresa.Text = "0.0.0.0"
+	Public Sub CheckGateway()
+		Dim gateway As String
+		gateway = ""
+		Tadresa.Text = "0.0.0.0"
         LocalGateways()
-		For nn = 1 To g
-			Tadresa = gatewayip(nn)
-			If Tadresa <> "0.0.0.0" And Tadresa <> "::" Then
-				nn = g
-				Me.Tadresa.Text = Tadresa
+		For nn = 1 To addressCount
+			gateway = gatewayip(nn)
+			If gateway <> "0.0.0.0" And gateway <> "::" Then
+				nn = addressCount
+				Tadresa.Text = gateway
 			End If
 		Next nn
 	End Sub
@@ -340,7 +339,7 @@ Partial Friend Class Form1
         Dim inaddr As String
 		Dim numaddr As Integer
 		inaddr = ""
-        Call Checkgatewayo() 'Get first ping device on device
+        Call CheckGateway() 'Get first ping device on device
         tmpAddresses(1) = Tadresa.Text
 		' With no gateway found, the loopback address is pinged instead.
 		If tmpAddresses(1) = "0.0.0.0" Then
@@ -528,7 +527,7 @@ Partial Friend Class Form1
     End Sub
 
     Private Sub oncmnu_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles oncmnu.Click, onctmnu.Click, Label11.Click
-        shell32.ShellExecute(Me.Handle.ToInt32, "open", "ncpa.cpl", Nothing, Nothing, 1)
+        shell32.ShellExecute(Me.Handle.ToInt32, "open", "ncpa.cpl", Nothing, Nothing, ShowCommands.SW_SHOWNORMAL)
     End Sub
 
     Private Sub abmnu_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles abmnu.Click, abtmnu.Click
@@ -537,12 +536,12 @@ Partial Friend Class Form1
 
     ''' <summary>Feedback and send to a friend: a message in the webmail the settings choose.</summary>
     Private Sub pfmnu_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pfmnu.Click, pftmnu.Click, swfmnu.Click, swftmnu.Click
-        shell32.ShellExecute(Me.Handle.ToInt32, "open", WebMailCustom, Nothing, Nothing, 1)
+        shell32.ShellExecute(Me.Handle.ToInt32, "open", WebMailCustom, Nothing, Nothing, ShowCommands.SW_SHOWNORMAL)
     End Sub
 
     ''' <summary>The profile of the network in use, where it is added or changed.</summary>
     Private Sub anwmnu_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles anwmnu.Click, anwtmnu.Click, Label8.Click, AddedBy.Click, Image1.Click, Label9.Click
-        shell32.ShellExecute(Me.Handle.ToInt32, "open", "http://www.tornedex.com/providers/", Nothing, Nothing, 1)
+        shell32.ShellExecute(Me.Handle.ToInt32, "open", "http://www.tornedex.com/providers/", Nothing, Nothing, ShowCommands.SW_SHOWNORMAL)
     End Sub
 
     Private Sub signinbutt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles signinbutt.Click, signinmbutt.Click
@@ -553,7 +552,7 @@ Partial Friend Class Form1
     Private Sub srchbutt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles srchbutt.Click, srchbutthot.Click, srchmnu.Click
         Dim words As String = googletxt.Text
         If localsrch.CheckState = CheckState.Checked And LocalSrchTxt <> "" Then words = words & " " & LocalSrchTxt
-        shell32.ShellExecute(Me.Handle.ToInt32, "open", "http://www.google.com/search?q=" & Uri.EscapeDataString(words), Nothing, Nothing, 1)
+        shell32.ShellExecute(Me.Handle.ToInt32, "open", "http://www.google.com/search?q=" & Uri.EscapeDataString(words), Nothing, Nothing, ShowCommands.SW_SHOWNORMAL)
     End Sub
 
     Private Sub rtstmnu_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rtstmnu.Click, Label10.Click
@@ -574,7 +573,7 @@ Partial Friend Class Form1
         Close()
     End Sub
 
-    ''' <summary>Exit: closing a hidden window ends the program (Form1_Closed).</summary>
+    ''' <summary>Exit: closing a hidden window ends the program (Form1_Closing).</summary>
     Private Sub emnu_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles emnu.Click, exmnu.Click
         Me.Hide()
         Close()

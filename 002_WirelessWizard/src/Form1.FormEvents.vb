@@ -101,7 +101,7 @@ Partial Friend Class Form1
 
         NextPingo = 0
         pingcurr = 5000
-        Checkgatewayo()
+        CheckGateway()
         ' Index 0 is never filled. Items 1 to 11 become list entries 0 to 10.
         Dim addressList(12) As String
         addressList(1) = IIf(Tadresa.Text <> "0.0.0.0", "gateway", "-----------------------------------")
@@ -265,13 +265,12 @@ Partial Friend Class Form1
         srchbutt.Visible = True
         srchbutthot.Visible = False
     End Sub
-    Private Sub Form1_Closed(ByVal eventSender As System.Object, ByVal eventArgs As CancelEventArgs) Handles Me.Closing
+    Private Sub Form1_Closing(ByVal eventSender As System.Object, ByVal eventArgs As CancelEventArgs) Handles Me.Closing
 
         ' Closing while the window is visible and in normal state only cancels the close and goes
         ' to the tray. Closing from any other state ends the process.
         If (Me.WindowState = FormWindowState.Normal And Me.Visible = True) Then
-            ' This always evaluates to True, so the close is cancelled.
-            eventArgs.Cancel = IIf(False, False, True)
+            eventArgs.Cancel = True
             MinimizeToTray()
         Else
             tmrAutoping.Enabled = False

@@ -463,7 +463,7 @@ namchng:
     End Sub
 
     Private Sub offbanner_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles offbanner.Click
-        Pinger2012PInvoke.SafeNative.shell32.ShellExecute(Me.Handle.ToInt32, "open", offbannerlink, Nothing, Nothing, 1)
+        Pinger2012PInvoke.SafeNative.shell32.ShellExecute(Me.Handle.ToInt32, "open", offbannerlink, Nothing, Nothing, ShowCommands.SW_SHOWNORMAL)
     End Sub
 
 End Class

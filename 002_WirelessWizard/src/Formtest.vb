@@ -264,7 +264,7 @@ Partial Friend Class Formtest
     Private Sub tmrtest_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tmrtest.Tick
         Dim echo As Pinger2012PInvoke.UnsafeNative.Structures.Icmp_Echo_Reply = Pinger2012PInvoke.UnsafeNative.Structures.Icmp_Echo_Reply.CreateInstance
         If cip.Text = "" Then
-            Form1.DefInstance.Checkgatewayo()
+            Form1.DefInstance.CheckGateway()
             Verdict(cip, Form1.DefInstance.Tadresa.Text <> "0.0.0.0")
         ElseIf clink.Text = "" Then
             If WirelessType() = "WiFi" Then

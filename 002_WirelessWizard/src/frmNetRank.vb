@@ -37,7 +37,7 @@ Friend Class frmNetRank
     End Sub
 
     Private Sub Label9_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Label9.Click
-        SafeNative.shell32.ShellExecute(Form1.DefInstance.Handle.ToInt32, "open", "http://www.netrank-vendor.example/netrank/index.php?date=" & Text4.Text & "&provider=" & Module1.CompName, vbNullString, vbNullString, 1)
+        SafeNative.shell32.ShellExecute(Form1.DefInstance.Handle.ToInt32, "open", "http://www.netrank-vendor.example/netrank/index.php?date=" & Text4.Text & "&provider=" & Module1.CompName, vbNullString, vbNullString, ShowCommands.SW_SHOWNORMAL)
     End Sub
     Private Sub starthot_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles starthot.Click
         On Error Resume Next

@@ -5,7 +5,7 @@ Imports System.Text
 Imports System.Net.Dns
 
 Module modIP
-    Public g As Integer
+    Public addressCount As Integer
     ''' <summary>
     ''' Eleven slots (0 to 10). LocalGateways only writes slots 1 to 9.
     ''' </summary>
@@ -180,12 +180,12 @@ Module modIP
 
     ''' <summary>
     ''' Returns 0 when there are no interfaces and True otherwise. Results go to the shared
-    ''' gatewayip and g.
+    ''' gatewayip and addressCount.
     ''' </summary>
     Public Function LocalGateways()
         ' Count the number of gateways
 
-        g = 0
+        addressCount = 0
 
         Dim allNetworkInterfaces() As NetworkInterface
 
@@ -204,10 +204,10 @@ Module modIP
             Dim ipProperties As IPInterfaceProperties = nicNetInterface.GetIPProperties()
             Dim gatewayAddresses As GatewayIPAddressInformationCollection = ipProperties.GatewayAddresses
             For Each gatewayAddress As GatewayIPAddressInformation In gatewayAddresses
-                ' Slot 0 is never written. Once g reaches 9, every further gateway overwrites slot
-                ' 9, so g holds at most 9 and the last gateway wins.
-                If g < 9 Then g = g + 1
-                gatewayip(g) = gatewayAddress.Address.ToString
+                ' Slot 0 is never written. Once addressCount reaches 9, every further gateway overwrites slot
+                ' 9, so addressCount holds at most 9 and the last gateway wins.
+                If addressCount < 9 Then addressCount = addressCount + 1
+                gatewayip(addressCount) = gatewayAddress.Address.ToString
             Next
 
         Next
@@ -225,8 +225,8 @@ Module modIP
         'Returns the number of DNS servers found.
         Dim allNetworkInterfaces() As NetworkInterface
 
-        ' g is shared with LocalGateways, so each call resets the other's count.
-        g = 0
+        ' addressCount is shared with LocalGateways, so each call resets the other's count.
+        addressCount = 0
 
         allNetworkInterfaces = NetworkInterface.GetAllNetworkInterfaces()
 
@@ -242,12 +242,12 @@ Module modIP
             For Each dnsAddress As IPAddress In dnsAddresses
                 ' The caller's array must have room for every address. Addresses without a dot are
                 ' blanked and their slot reused, so only IPv4 servers are counted.
-                dnssvr(g) = dnsAddress.ToString
+                dnssvr(addressCount) = dnsAddress.ToString
 
-                If InStr(dnssvr(g), ".") > 0 Then
-                    g = g + 1
+                If InStr(dnssvr(addressCount), ".") > 0 Then
+                    addressCount = addressCount + 1
                 Else
-                    dnssvr(g) = ""
+                    dnssvr(addressCount) = ""
                 End If
 
             Next dnsAddress
@@ -258,19 +258,19 @@ Module modIP
 
         Next nicNetInterface
 
-        GetDNSServers = g
+        GetDNSServers = addressCount
         Exit Function
 
 
     End Function
 
-    Public Function TrimName(ByRef co As String, ByRef kolik As Integer) As String
+    Public Function TrimName(ByRef sName As String, ByRef maxLength As Integer) As String
         ' Purpose: Trim off too long names
         ' Takes: String and indication how long could be this string
         ' Returns: Trimmed string
-        If co.Length > kolik Then
-            TrimName = Microsoft.VisualBasic.Left(co, kolik - 3) & "..."
-        Else : TrimName = co
+        If sName.Length > maxLength Then
+            TrimName = Microsoft.VisualBasic.Left(sName, maxLength - 3) & "..."
+        Else : TrimName = sName
         End If
 
     End Function

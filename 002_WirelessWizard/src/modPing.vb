@@ -6,32 +6,32 @@ Module modPing
 
     Private Const IP_SUCCESS As Integer = 0
     Private Const IP_STATUS_BASE As Integer = 11000
-    Private Const IP_BUF_TOO_SMALL As Integer = (11000 + 1)
-    Private Const IP_DEST_NET_UNREACHABLE As Integer = (11000 + 2)
-    Private Const IP_DEST_HOST_UNREACHABLE As Integer = (11000 + 3)
-    Private Const IP_DEST_PROT_UNREACHABLE As Integer = (11000 + 4)
-    Private Const IP_DEST_PORT_UNREACHABLE As Integer = (11000 + 5)
-    Private Const IP_NO_RESOURCES As Integer = (11000 + 6)
-    Private Const IP_BAD_OPTION As Integer = (11000 + 7)
-    Private Const IP_HW_ERROR As Integer = (11000 + 8)
-    Private Const IP_PACKET_TOO_BIG As Integer = (11000 + 9)
-    Private Const IP_REQ_TIMED_OUT As Integer = (11000 + 10)
-    Private Const IP_BAD_REQ As Integer = (11000 + 11)
-    Private Const IP_BAD_ROUTE As Integer = (11000 + 12)
-    Private Const IP_TTL_EXPIRED_TRANSIT As Integer = (11000 + 13)
-    Private Const IP_TTL_EXPIRED_REASSEM As Integer = (11000 + 14)
-    Private Const IP_PARAM_PROBLEM As Integer = (11000 + 15)
-    Private Const IP_SOURCE_QUENCH As Integer = (11000 + 16)
-    Private Const IP_OPTION_TOO_BIG As Integer = (11000 + 17)
-    Private Const IP_BAD_DESTINATION As Integer = (11000 + 18)
-    Private Const IP_ADDR_DELETED As Integer = (11000 + 19)
-    Private Const IP_SPEC_MTU_CHANGE As Integer = (11000 + 20)
-    Private Const IP_MTU_CHANGE As Integer = (11000 + 21)
-    Private Const IP_UNLOAD As Integer = (11000 + 22)
-    Private Const IP_ADDR_ADDED As Integer = (11000 + 23)
-    Private Const IP_GENERAL_FAILURE As Integer = (11000 + 50)
-    Private Const MAX_IP_STATUS As Integer = (11000 + 50)
-    Private Const IP_PENDING As Integer = (11000 + 255)
+    Private Const IP_BUF_TOO_SMALL As Integer = (IP_STATUS_BASE + 1)
+    Private Const IP_DEST_NET_UNREACHABLE As Integer = (IP_STATUS_BASE + 2)
+    Private Const IP_DEST_HOST_UNREACHABLE As Integer = (IP_STATUS_BASE + 3)
+    Private Const IP_DEST_PROT_UNREACHABLE As Integer = (IP_STATUS_BASE + 4)
+    Private Const IP_DEST_PORT_UNREACHABLE As Integer = (IP_STATUS_BASE + 5)
+    Private Const IP_NO_RESOURCES As Integer = (IP_STATUS_BASE + 6)
+    Private Const IP_BAD_OPTION As Integer = (IP_STATUS_BASE + 7)
+    Private Const IP_HW_ERROR As Integer = (IP_STATUS_BASE + 8)
+    Private Const IP_PACKET_TOO_BIG As Integer = (IP_STATUS_BASE + 9)
+    Private Const IP_REQ_TIMED_OUT As Integer = (IP_STATUS_BASE + 10)
+    Private Const IP_BAD_REQ As Integer = (IP_STATUS_BASE + 11)
+    Private Const IP_BAD_ROUTE As Integer = (IP_STATUS_BASE + 12)
+    Private Const IP_TTL_EXPIRED_TRANSIT As Integer = (IP_STATUS_BASE + 13)
+    Private Const IP_TTL_EXPIRED_REASSEM As Integer = (IP_STATUS_BASE + 14)
+    Private Const IP_PARAM_PROBLEM As Integer = (IP_STATUS_BASE + 15)
+    Private Const IP_SOURCE_QUENCH As Integer = (IP_STATUS_BASE + 16)
+    Private Const IP_OPTION_TOO_BIG As Integer = (IP_STATUS_BASE + 17)
+    Private Const IP_BAD_DESTINATION As Integer = (IP_STATUS_BASE + 18)
+    Private Const IP_ADDR_DELETED As Integer = (IP_STATUS_BASE + 19)
+    Private Const IP_SPEC_MTU_CHANGE As Integer = (IP_STATUS_BASE + 20)
+    Private Const IP_MTU_CHANGE As Integer = (IP_STATUS_BASE + 21)
+    Private Const IP_UNLOAD As Integer = (IP_STATUS_BASE + 22)
+    Private Const IP_ADDR_ADDED As Integer = (IP_STATUS_BASE + 23)
+    Private Const IP_GENERAL_FAILURE As Integer = (IP_STATUS_BASE + 50)
+    Private Const MAX_IP_STATUS As Integer = (IP_STATUS_BASE + 50)
+    Private Const IP_PENDING As Integer = (IP_STATUS_BASE + 255)
 
     Private Const PING_TIMEOUT As Integer = 500
     Private Const PINGL_TIMEOUT As Integer = 2000
@@ -70,13 +70,11 @@ L0:
         Dim lRet As Integer = 0
 
         'output for ping command in form of IP address
-        Dim oPing As Object = New Ping()
+        Dim oPing As New Ping()
         Dim oReply As PingReply
         Try
 
-            ' oPing is typed Object, so Send is bound at run time and its result is cast back to
-            ' PingReply.
-            oReply = CType(oPing.Send(sAddress, PING_TIMEOUT, Encoding.UTF8.GetBytes(sDataToSend)), PingReply)
+            oReply = oPing.Send(sAddress, PING_TIMEOUT, Encoding.UTF8.GetBytes(sDataToSend))
             ' IPStatus values follow the 11000-based codes declared above, so GetStatusCode can
             ' translate this result.
             lRet = CType(oReply.Status, Integer)
@@ -90,7 +88,7 @@ L0:
             Dim MyDocsPath As String = Environment.GetFolderPath(Environment.SpecialFolder.Personal)
             ' The log goes to the user's documents folder, which the user can write to, unlike an
             ' install folder. AppendAllText creates the file if it is missing.
-            System.IO.File.AppendAllText(MyDocsPath & Convert.ToString("\wirelesswizard.log"), Convert.ToString((DateTime.Now.ToString() & " PingS Error occurred: " & ex.Message) + Environment.NewLine))
+            System.IO.File.AppendAllText(MyDocsPath & "\wirelesswizard.log", DateTime.Now.ToString() & " PingS Error occurred: " & ex.Message & Environment.NewLine)
             ' Any exception is reported as a timeout, and the round-trip time is set to the full
             ' timeout. Callers cannot tell a thrown error from a real timeout.
             lRet = IP_REQ_TIMED_OUT
@@ -112,11 +110,11 @@ L0:
         Dim lRet As Integer = 0
 
         'output for ping command in form of IP address
-        Dim oPing As Object = New Ping()
+        Dim oPing As New Ping()
         Dim oReply As PingReply
         Try
 
-            oReply = CType(oPing.Send(sAddress, PINGL_TIMEOUT, Encoding.UTF8.GetBytes(sDataToSend)), PingReply)
+            oReply = oPing.Send(sAddress, PINGL_TIMEOUT, Encoding.UTF8.GetBytes(sDataToSend))
             lRet = CType(oReply.Status, Integer)
 
             'return info to calling sub
@@ -125,7 +123,7 @@ L0:
 
         Catch ex As Exception
             Dim MyDocsPath As String = Environment.GetFolderPath(Environment.SpecialFolder.Personal)
-            System.IO.File.AppendAllText(MyDocsPath & Convert.ToString("\wirelesswizard.log"), Convert.ToString((DateTime.Now.ToString() & " PingL Error occurred: " & ex.Message) + Environment.NewLine))
+            System.IO.File.AppendAllText(MyDocsPath & "\wirelesswizard.log", DateTime.Now.ToString() & " PingL Error occurred: " & ex.Message & Environment.NewLine)
             lRet = IP_REQ_TIMED_OUT
             ECHO.Datasize = 32
             ECHO.Roundtriptime = PINGL_TIMEOUT
