@@ -142,11 +142,10 @@ Friend Class frmNetRank
         starthot.Visible = False
     End Sub
     Private Sub Resulting()
-        Dim webangebot As String
+        Dim results As String
         Dim b1 As String
         Dim lev As Byte
-        Dim antw As String
-        Dim achtung As Boolean
+        Dim rating As String
         Dim curseek As String = ""
         Dim seekval As Integer
         Dim secval As Byte
@@ -331,21 +330,21 @@ Friend Class frmNetRank
             'Start Total Rank (score)
             Select Case totalrank
                 Case 0 To 9
-                    antw = "Very Poor Connection"
+                    rating = "Very Poor Connection"
                 Case 10 To 19
-                    antw = "Poor Connection"
+                    rating = "Poor Connection"
                 Case 20 To 39
-                    antw = "Fair Connection"
+                    rating = "Fair Connection"
                 Case 40 To 59
-                    antw = "Good Connection"
+                    rating = "Good Connection"
                 Case 60 To 74
-                    antw = "Very Good Connection"
+                    rating = "Very Good Connection"
                 Case 75 To 89
-                    antw = "Excellent Connection"
+                    rating = "Excellent Connection"
                 Case Else
-                    antw = "The Fastest Connection Possible"
+                    rating = "The Fastest Connection Possible"
             End Select
-            Label5.Text = "Network Score = " & totalrank & "/100" & Environment.NewLine & antw
+            Label5.Text = "Network Score = " & totalrank & "/100" & Environment.NewLine & rating
             ' The best score is kept per public IP and gateway pair. A missing entry counts as 0.
             ' Only a higher score is saved and shown on Form1.
             Dim rvar As String = (MainPublicIp & "-" & MainGateway)
@@ -373,10 +372,10 @@ Friend Class frmNetRank
 
             ' Val reads leading digits, so "1234kbps" gives 1234 and "Not tested" gives 0. Upload
             ' is always sent as 0.
-            webangebot = "datum=" & Text4.Text & "&score=" & totalrank & "&down=" & Int(Val(bndwLbl.Text)) & "&up=0" & "&jitter=" & Int(Val(jittres.Text)) & "&latency=" & Int(Val(latres.Text)) & "&missed=" & Int(Val(lossres.Text)) & "&provider=" & Module1.CompName & "&publicip=" & MainPublicIp & "&gtw=" & MainGateway
-            curl = ("http://www.netrank-vendor.example/providers/addnetrank.php?" & webangebot)
+            results = "datum=" & Text4.Text & "&score=" & totalrank & "&down=" & Int(Val(bndwLbl.Text)) & "&up=0" & "&jitter=" & Int(Val(jittres.Text)) & "&latency=" & Int(Val(latres.Text)) & "&missed=" & Int(Val(lossres.Text)) & "&provider=" & Module1.CompName & "&publicip=" & MainPublicIp & "&gtw=" & MainGateway
+            curl = ("http://www.netrank-vendor.example/providers/addnetrank.php?" & results)
             b1 = My.Application.Info.DirectoryPath & "\dummy7.html"
-            achtung = DownloadFile(curl, b1)
+            DownloadFile(curl, b1)
         End If
 
     End Sub
@@ -385,8 +384,7 @@ Friend Class frmNetRank
         Resulting()
     End Sub
     Private Sub SendAPing()
-        Dim PingVal, err, rank As Integer
-        Dim prozent As Decimal
+        Dim PingVal, nulPosition, rank As Integer
 
         Dim Res As UnsafeNative.Structures.Icmp_Echo_Reply = UnsafeNative.Structures.Icmp_Echo_Reply.CreateInstance
 
@@ -402,7 +400,6 @@ Friend Class frmNetRank
             Text3(2).Text = Res.Roundtriptime & " ms"
             Text3(3).Text = Res.Datasize & " bytes"
             sentcount += 1
-            Dim cis As Char
             If (PingVal = 0) Then
                 If (pingcurr = 5000) Then
                     pingcurr = Res.Roundtriptime
@@ -460,12 +457,10 @@ Friend Class frmNetRank
                 rank = 0
             End If
             rank = AddPing(rank)
-            prozent = rank / 255 * 100
-            cis = vbNullChar
             ' The reply payload is cut at its first NUL character.
-            If (Strings.Left(Res.Data, 1) <> cis.ToString) Then
-                err = (CInt(Res.Data.IndexOf(cis.ToString)) + 1)
-                Text3(4).Text = Strings.Left(Res.Data, err - 1)
+            If (Strings.Left(Res.Data, 1) <> vbNullChar) Then
+                nulPosition = Res.Data.IndexOf(vbNullChar) + 1
+                Text3(4).Text = Strings.Left(Res.Data, nulPosition - 1)
             End If
 
             Text3(5).Text = Res.Datapointer
@@ -508,47 +503,45 @@ Friend Class frmNetRank
         Form1.DefInstance.tmrAutoping.Enabled = True
     End Sub
     Private Sub DWNLComplete()
-        Dim rkb As Double
         Dim avsp As Double
-        Dim nuksec As Byte
+        Dim bandwidthRank As Byte
         ' Speed is 63256 divided by the elapsed seconds, floored. 2.0 s gives 31628, which scores
         ' 30/50. Elapsed time runs from s1, taken before DownloadFileAsync, to the 100% progress
         ' report, so connection setup is included. If s2 equals s1, the division gives infinity
         ' and lands in Case Else, which scores 50.
         avsp = Math.Floor(63256 / (s2 - s1))
-        rkb = avsp
-        Select Case rkb
+        Select Case avsp
             Case 0 To 255
-                nuksec = 0
+                bandwidthRank = 0
             Case 256 To 512
-                nuksec = 5
+                bandwidthRank = 5
             Case 513 To 1024
-                nuksec = 10
+                bandwidthRank = 10
             Case 1025 To 4096
-                nuksec = 15
+                bandwidthRank = 15
             ' Select Case takes the first matching range, so 4096 scores 15.
             Case 4096 To 8000
-                nuksec = 20
+                bandwidthRank = 20
             Case 8001 To 15000
-                nuksec = 25
+                bandwidthRank = 25
             Case 15001 To 40000
-                nuksec = 30
+                bandwidthRank = 30
             Case 40001 To 100000
-                nuksec = 35
+                bandwidthRank = 35
             Case 100001 To 250000
-                nuksec = 40
+                bandwidthRank = 40
             Case 250001 To 500000
-                nuksec = 45
+                bandwidthRank = 45
             Case Else
-                nuksec = 50
+                bandwidthRank = 50
         End Select
         progressLbl.Text = "Now Testing:  1/5 Bandwidth (Progress 100%)"
         progressLbl.Refresh()
         ProgressBar1.Value = 100
 
         bndwLbl.Text = avsp & "kbps"
-        partrank(0).Text = nuksec & "/50"
-        totalrank += nuksec
+        partrank(0).Text = bandwidthRank & "/50"
+        totalrank += bandwidthRank
     End Sub
     Private Sub WC_DownloadProgressChanged(ByVal sender As Object, ByVal e As System.Net.DownloadProgressChangedEventArgs) Handles WC.DownloadProgressChanged
         ' Runs on the UI thread because DownloadFileAsync was started from it. Maximum is 101, so

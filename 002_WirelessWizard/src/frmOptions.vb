@@ -82,8 +82,7 @@ Friend Class frmOptions
 	End Sub
 
 	Public Sub chkupdate_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkupdate.Click
-		Dim rSender As String ' For handling msgbox returnvalue
-		rSender = ""
+		Dim rSender As DialogResult ' For handling msgbox returnvalue
         Form1.DefInstance.tmrAutoping.Enabled = False
         Dim DWNsource As String
         Dim DWNdest As String
@@ -104,12 +103,12 @@ Friend Class frmOptions
 
             If Text1.Text <> Form1.DefInstance.Text Then
                 If LangSetup = "Spanish" Then
-                    rSender = CStr(MessageBox.Show("Nueva versión disponible! Descargar e instalar " + Text1.Text + " ?", "Actualización Info", MessageBoxButtons.YesNo))
+                    rSender = MessageBox.Show("Nueva versión disponible! Descargar e instalar " + Text1.Text + " ?", "Actualización Info", MessageBoxButtons.YesNo)
                 Else
-                    rSender = CStr(MessageBox.Show("New version available! Download and install " + Text1.Text + " ?", "Update Info", MessageBoxButtons.YesNo))
+                    rSender = MessageBox.Show("New version available! Download and install " + Text1.Text + " ?", "Update Info", MessageBoxButtons.YesNo)
                 End If
                 Label3.Visible = False
-                If rSender = "6" Then
+                If rSender = DialogResult.Yes Then
                     Label3.Text = "Please wait ..."
                     If LangSetup = "Spanish" Then
                         Label3.Text = "Por favor espera..."
@@ -122,9 +121,9 @@ Friend Class frmOptions
                         Form1.DefInstance.updLbl.Visible = False
                         Form1.DefInstance.blicktmr.Enabled = False
                         If LangSetup = "Spanish" Then
-                            rSender = CStr(MessageBox.Show("Actualización terminada!", "Éxito", MessageBoxButtons.OK, MessageBoxIcon.Information))
+                            rSender = MessageBox.Show("Actualización terminada!", "Éxito", MessageBoxButtons.OK, MessageBoxIcon.Information)
                         Else
-                            rSender = CStr(MessageBox.Show("Download complete, hit OK to update.", "Success", MessageBoxButtons.OK, MessageBoxIcon.Information))
+                            rSender = MessageBox.Show("Download complete, hit OK to update.", "Success", MessageBoxButtons.OK, MessageBoxIcon.Information)
                         End If
                         Label3.Visible = False
                         Me.Hide()
@@ -137,9 +136,9 @@ Friend Class frmOptions
 
                     Else
                         If LangSetup = "Spanish" Then
-                            rSender = CStr(MessageBox.Show("Incapaz descargar el archivo de la actualización! Por favor cheque más adelante.", "Error de la comunicación", MessageBoxButtons.OK, MessageBoxIcon.Information))
+                            rSender = MessageBox.Show("Incapaz descargar el archivo de la actualización! Por favor cheque más adelante.", "Error de la comunicación", MessageBoxButtons.OK, MessageBoxIcon.Information)
                         Else
-                            rSender = CStr(MessageBox.Show("Unable to download the update file! Please check later.", "Communication Error", MessageBoxButtons.OK, MessageBoxIcon.Information))
+                            rSender = MessageBox.Show("Unable to download the update file! Please check later.", "Communication Error", MessageBoxButtons.OK, MessageBoxIcon.Information)
                         End If
                         Label3.Visible = False
                     End If
@@ -148,17 +147,17 @@ Friend Class frmOptions
                 End If
             Else
                 If LangSetup = "Spanish" Then
-                    rSender = CStr(MessageBox.Show("Estás utilizando la versión actual.", "Actualización Info", MessageBoxButtons.OK, MessageBoxIcon.Information))
+                    rSender = MessageBox.Show("Estás utilizando la versión actual.", "Actualización Info", MessageBoxButtons.OK, MessageBoxIcon.Information)
                 Else
-                    rSender = CStr(MessageBox.Show("You are using current version.", "Update Info", MessageBoxButtons.OK, MessageBoxIcon.Information))
+                    rSender = MessageBox.Show("You are using current version.", "Update Info", MessageBoxButtons.OK, MessageBoxIcon.Information)
                 End If
                 Label3.Visible = False
             End If
         Else
             If LangSetup = "Spanish" Then
-                rSender = CStr(MessageBox.Show("Incapaz conectar con el servidor! Comprobar por favor más adelante.", "Error de la comunicación", MessageBoxButtons.OK, MessageBoxIcon.Information))
+                rSender = MessageBox.Show("Incapaz conectar con el servidor! Comprobar por favor más adelante.", "Error de la comunicación", MessageBoxButtons.OK, MessageBoxIcon.Information)
             Else
-                rSender = CStr(MessageBox.Show("Unable connect to the server! Please check later.", "Connection Error", MessageBoxButtons.OK, MessageBoxIcon.Information))
+                rSender = MessageBox.Show("Unable connect to the server! Please check later.", "Connection Error", MessageBoxButtons.OK, MessageBoxIcon.Information)
             End If
             Label3.Visible = False
 
@@ -225,8 +224,6 @@ Friend Class frmOptions
 	End Sub
 
 	Private Sub frmOptions_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
-		Dim rSender As String
-		rSender = ""
 		Me.BackColor = Color1
 		chkTray.BackColor = Color1
         chkStartTray.BackColor = Color1

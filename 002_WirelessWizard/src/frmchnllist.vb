@@ -229,22 +229,22 @@ Friend Class frmchnllist
 			For i As Integer = 1 To larr.GetUpperBound(0)
 				If larr(i).IndexOf("BSSID 1") >= 0 Then
 					ssid = larr(i - 1).Trim
-					' The IIf test is always False, so index is the position after the first ": "
-					' and Mid starts just past it: "Name : abc" gives "abc", and an SSID containing
-					' ": " is kept whole. Without ": " only the first character is dropped.
-					index = IIf((ssid = "" And False), 0, ssid.IndexOf(": ") + 1)
+					' index is the position after the first ": " and Mid starts just past it: "Name
+					' : abc" gives "abc", and an SSID containing ": " is kept whole. Without ": "
+					' only the first character is dropped.
+					index = ssid.IndexOf(": ") + 1
 					ssid = Mid(ssid, index + 2)
 					
 					sn = larr(i).Trim
-                    index = IIf((sn = "" And False), 0, sn.LastIndexOf(": ") + 1)
+                    index = sn.LastIndexOf(": ") + 1
                     sn = Mid(sn, index + 2)
 					
 					rssi = larr(i + 1).Trim
-					index = IIf((rssi = "" And False), 0, rssi.LastIndexOf(": ") + 1)
+					index = rssi.LastIndexOf(": ") + 1
 					rssi = Mid(rssi, index + 2)
 					
 					chl = larr(i + 2).Trim
-					index = IIf((chl = "" And False), 0, chl.LastIndexOf(": ") + 1)
+					index = chl.LastIndexOf(": ") + 1
 					chl = Mid(chl, index + 2)
 					
                     ' Drops the last character before Val. An empty value makes Left fail on
@@ -264,10 +264,10 @@ Friend Class frmchnllist
 					If Val(chl) < 15 And (n < 20) Then
 						
 						ListView1.Items.Add(sn.ToUpper())
-						ListView1.Items.Item(CInt(n + 1) - 1).SubItems.Add(ssid)
+						ListView1.Items.Item(CInt(n)).SubItems.Add(ssid)
 						
-						ListView1.Items(CInt(n + 1) - 1).SubItems.Add(chl)
-                        ListView1.Items.Item(CInt(n + 1) - 1).SubItems.Add(CStr(rssiV) & "dBm")
+						ListView1.Items(CInt(n)).SubItems.Add(chl)
+                        ListView1.Items.Item(CInt(n)).SubItems.Add(CStr(rssiV) & "dBm")
                         
 						' Labelssid still holds the previous scan here, so a network the user hid
 						' stays unchecked after a refresh. It is read before Checked is set, because
@@ -279,7 +279,7 @@ Friend Class frmchnllist
 						
 						'only add checkzero for the first 20 networks.  any more than 20 networks at any given single channel isn't efficiently handled by the system
 						If n < 20 Then
-							ListView1.Items.Item(CInt(n + 1) - 1).Checked = Not hidden
+							ListView1.Items.Item(CInt(n)).Checked = Not hidden
 						End If
 						
 						' The +10 offset keeps channel minus 2 inside parV, so channels 1, 6 and
@@ -311,7 +311,7 @@ Friend Class frmchnllist
                         Labelssid(CInt(n)).Width = parab(CInt(n)).Width
                         Labelssid(CInt(n)).ForeColor = parab(CInt(n)).BorderColor
                         Labelssid(CInt(n)).BackColor = System.Drawing.Color.White
-                        If ListView1.Items(CInt(n + 1) - 1).Checked = True Then
+                        If ListView1.Items(CInt(n)).Checked = True Then
                             parab(CInt(n)).Visible = True
                             Labelssid(CInt(n)).Visible = True
                         Else
@@ -364,16 +364,16 @@ Friend Class frmchnllist
 		
 	End Sub
 	
-    Private Function MyTwipsToPixelsX(ByVal intPixels As Integer) As Integer
+    Private Function MyTwipsToPixelsX(ByVal twips As Integer) As Integer
         Dim MyGraphics As System.Drawing.Graphics = Me.CreateGraphics()
         ' There are 1440 twips per inch, so at 96 DPI 500 twips is 33 pixels.
-        MyTwipsToPixelsX = CInt(intPixels * MyGraphics.DpiX / 1440)
+        MyTwipsToPixelsX = CInt(twips * MyGraphics.DpiX / 1440)
         MyGraphics.Dispose()
     End Function
-    Private Function MyTwipsToPixelsY(ByVal intPixels As Integer) As Integer
+    Private Function MyTwipsToPixelsY(ByVal twips As Integer) As Integer
         Dim MyGraphics As System.Drawing.Graphics
         MyGraphics = Me.CreateGraphics()
-        MyTwipsToPixelsY = CInt(intPixels * MyGraphics.DpiY / 1440)
+        MyTwipsToPixelsY = CInt(twips * MyGraphics.DpiY / 1440)
         MyGraphics.Dispose()
     End Function
 

@@ -53,7 +53,7 @@ Module modRegistry
                                  ByRef sKeyName As String) As String
         Dim retval As String = String.Empty
         Dim receive As String = ""
-        Dim dwDataType As Integer
+        Dim dataSize As Integer
 
         ' Purpose : Return string values for the input subkey of a key.
         ' Takes   : hSubKey - Handle to an open subkey of a key.
@@ -62,17 +62,16 @@ Module modRegistry
 
         If hSubKey Then
             receive = ""
-            dwDataType = 0
+            dataSize = 0
 
             ' The first query uses an empty buffer, so ERROR_MORE_DATA means the value exists.
-            ' dwDataType sits in the size position and comes back with the needed length, which
-            ' sizes the buffer below.
-            If RegQueryValueEx(hSubKey, sKeyName, 0, 0, receive, dwDataType) = ERROR_MORE_DATA Then
-                receive = New String(" ", dwDataType)
+            ' dataSize comes back with the needed length, which sizes the buffer below.
+            If RegQueryValueEx(hSubKey, sKeyName, 0, 0, receive, dataSize) = ERROR_MORE_DATA Then
+                receive = New String(" ", dataSize)
 
                 ' Only a successful second query sets a value. Any other result leaves the empty
                 ' string.
-                If RegQueryValueEx(hSubKey, sKeyName, 0, 0, receive, dwDataType) = ERROR_SUCCESS Then
+                If RegQueryValueEx(hSubKey, sKeyName, 0, 0, receive, dataSize) = ERROR_SUCCESS Then
                     retval = TrimNull(receive)
                 End If
             End If

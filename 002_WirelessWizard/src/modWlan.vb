@@ -151,15 +151,13 @@ Module modWlan
 
             For intx = 0 To chnlArray.GetUpperBound(0)
 
-                If currentdschnl = CInt(chnlArray(intx)) Then ChnlCh = CStr(intx + 1)
+                If currentdschnl = chnlArray(intx) Then ChnlCh = CStr(intx + 1)
 
             Next intx
 
         Next
 
         ChnlAP = ChnlCh
-
-        If ChnlAP = "" Then ChnlAP = ""
 
     End Function
 
@@ -179,7 +177,7 @@ Module modWlan
             onecard = byte_Card.InstanceName
             ' Names are only added here and never cleared, so each call appends the adapters
             ' again.
-            frmOptions.DefInstance.wificard.Items.Add(CObj(onecard))
+            frmOptions.DefInstance.wificard.Items.Add(onecard)
 
         Next
 
@@ -206,11 +204,11 @@ Module modWlan
         For Each i As String In commandLineOutput.Split(Environment.NewLine)
             i = i.Trim()
 
-            ' The first branch of IIf is never taken, so this is always the 1-based position of
-            ' the first ": ", or 0 when there is none, so a name holding ": " is kept whole. For
+            ' The 1-based position of the first ": ", or 0 when there is none, so a name holding
+            ' ": " is kept whole. For
             ' example, "State : connected" gives 7, and Mid$ from 9 returns "connected". Requiring
             ' more than 1 skips lines with nothing before the colon.
-            statePosition = IIf(i = "" And 0 = 1, 0, i.IndexOf(": ") + 1)
+            statePosition = i.IndexOf(": ") + 1
 
             If statePosition > 1 Then
                 ' A STATE line begins a new interface block and clears what was collected for the
@@ -322,7 +320,7 @@ NoNetsh:
     End Function
 
     Public Function VistaCH() As String
-        Dim sChnl As String = ""
+        Dim sBssid As String = ""
         Dim NetshPath As String = FindNetsh()
         If NetshPath = "" Then
             Return "Error"
@@ -331,35 +329,35 @@ NoNetsh:
         Dim commandLineOutput As String = CmdOutput.GetCommandOutput(NetshPath)
         Dim spos As Integer
         Dim st As String = ""
-        Dim sSignal As String = ""
+        Dim sChannel As String = ""
 
         For Each s As String In commandLineOutput.Split(Environment.NewLine)
             s = s.Trim()
-            spos = IIf(s = "" And 0 = 1, 0, s.LastIndexOf(": ") + 1)
+            spos = s.LastIndexOf(": ") + 1
             If spos > 1 Then
                 If s.ToUpper().StartsWith("STATE ") Or s.ToUpper().StartsWith("ESTADO ") Then
                     st = Mid$(s, spos + 2)
-                    sChnl = ""
-                    sSignal = ""
-                ElseIf s.ToUpper().StartsWith("BSSID ") And sChnl = "" Then
-                    sChnl = Mid$(s, spos + 2)
+                    sBssid = ""
+                    sChannel = ""
+                ElseIf s.ToUpper().StartsWith("BSSID ") And sBssid = "" Then
+                    sBssid = Mid$(s, spos + 2)
                 ElseIf s.ToUpper().StartsWith("CHANNEL ") Or s.ToUpper().StartsWith("CANAL ") Then
-                    sSignal = Mid$(s, spos + 2)
+                    sChannel = Mid$(s, spos + 2)
                 End If
             End If
 
-            If st.ToUpper() = "CONNECTED" And sChnl <> "" And sSignal <> "" Then
+            If st.ToUpper() = "CONNECTED" And sBssid <> "" And sChannel <> "" Then
                 Exit For
             End If
-            If st.ToUpper() = "CONECTADO" And sChnl <> "" And sSignal <> "" Then
+            If st.ToUpper() = "CONECTADO" And sBssid <> "" And sChannel <> "" Then
                 Exit For
             End If
         Next
 
-        If (st.ToUpper() = "CONNECTED" And sChnl <> "") Or (st.ToUpper() = "CONECTADO" And sChnl <> "") Then
+        If (st.ToUpper() = "CONNECTED" And sBssid <> "") Or (st.ToUpper() = "CONECTADO" And sBssid <> "") Then
             ' The result is the BSSID in upper case, a comma, then the channel. When not
             ' connected, " , " keeps the same two-part shape.
-            Return sChnl.ToUpper + "," + sSignal
+            Return sBssid.ToUpper + "," + sChannel
         Else
             Return " , "
         End If
@@ -384,7 +382,7 @@ NoNetsh:
         For Each i As String In commandLineOutput.Split(Environment.NewLine)
             i = i.Trim()
 
-            statePosition = IIf(i = "" And 0 = 1, 0, i.LastIndexOf(": ") + 1)
+            statePosition = i.LastIndexOf(": ") + 1
 
             If statePosition > 1 Then
                 If i.ToUpper().StartsWith("STATE ") Or i.ToUpper().StartsWith("ESTADO ") Then
@@ -430,7 +428,7 @@ NoNetsh:
         For Each i As String In commandLineOutput.Split(Environment.NewLine)
             i = i.Trim()
 
-            statePosition = IIf(i = "" And 0 = 1, 0, i.LastIndexOf(": ") + 1)
+            statePosition = i.LastIndexOf(": ") + 1
 
             If statePosition > 1 Then
                 If i.ToUpper().StartsWith("STATE ") Or i.ToUpper().StartsWith("ESTADO ") Then
@@ -475,7 +473,7 @@ NoNetsh:
         For Each i As String In commandLineOutput.Split(Environment.NewLine)
             i = i.Trim()
 
-            statePosition = IIf(i = "" And 0 = 1, 0, i.LastIndexOf(": ") + 1)
+            statePosition = i.LastIndexOf(": ") + 1
 
             If statePosition > 1 Then
                 If i.ToUpper().StartsWith("STATE ") Or i.ToUpper().StartsWith("ESTADO ") Then
@@ -519,7 +517,7 @@ NoNetsh:
         For Each i As String In commandLineOutput.Split(Environment.NewLine)
             i = i.Trim()
 
-            statePosition = IIf(i = "" And 0 = 1, 0, i.LastIndexOf(": ") + 1)
+            statePosition = i.LastIndexOf(": ") + 1
 
             If statePosition > 1 Then
                 If i.ToUpper().StartsWith("STATE ") Or i.ToUpper().StartsWith("ESTADO ") Then
@@ -564,7 +562,7 @@ NoNetsh:
         For Each i As String In commandLineOutput.Split(Environment.NewLine)
             i = i.Trim()
 
-            statePosition = IIf(i = "" And 0 = 1, 0, i.LastIndexOf(": ") + 1)
+            statePosition = i.LastIndexOf(": ") + 1
 
             If statePosition > 1 Then
                 If i.ToUpper().StartsWith("STATE ") Or i.ToUpper().StartsWith("ESTADO ") Then
@@ -609,7 +607,7 @@ NoNetsh:
         For Each i As String In commandLineOutput.Split(Environment.NewLine)
             i = i.Trim()
 
-            statePosition = IIf(i = "" And 0 = 1, 0, i.LastIndexOf(": ") + 1)
+            statePosition = i.LastIndexOf(": ") + 1
 
             If statePosition > 1 Then
                 If i.ToUpper().StartsWith("STATE ") Or i.ToUpper().StartsWith("ESTADO ") Then
@@ -653,7 +651,7 @@ NoNetsh:
         For Each i As String In commandLineOutput.Split(Environment.NewLine)
             i = i.Trim()
 
-            statePosition = IIf(i = "" And 0 = 1, 0, i.LastIndexOf(": ") + 1)
+            statePosition = i.LastIndexOf(": ") + 1
 
             If statePosition > 1 Then
                 If i.ToUpper().StartsWith("STATE ") Or i.ToUpper().StartsWith("ESTADO ") Then
