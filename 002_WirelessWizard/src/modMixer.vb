@@ -244,7 +244,6 @@ Public Class modMixer
 		Dim hr As Integer
 		
 		Dim mxcSize As Integer
-		Dim mxcdSize As Integer
 		Dim controlType As Integer
 		Dim nbControls As Integer
 		Dim retval As Boolean
@@ -273,7 +272,6 @@ Public Class modMixer
 			If hr = MMSYSERR_NOERROR Then
 				' Fill the MIXERLINECONTROLS structure.
 				mxcSize = 152
-				mxcdSize = Marshal.SizeOf(GetType(MIXERCONTROL))
 				controlType = ctrlType
 				nbControls = 1
 				
@@ -300,9 +298,9 @@ Public Class modMixer
 				If Not retval Then Return False
 				
 				' Details for volume control
-				Dim mxcdtruct As Integer = Marshal.SizeOf(GetType(MIXERCONTROLDETAILS))
+				Dim mxcdStruct As Integer = Marshal.SizeOf(GetType(MIXERCONTROLDETAILS))
 				Dim mxcdUnsigned As Integer = Marshal.SizeOf(GetType(MIXERCONTROLDETAILS_UNSIGNED))
-				mxcd.cbStruct = mxcdtruct
+				mxcd.cbStruct = mxcdStruct
 				mxcd.dwControlID = mxc.dwControlID
 				mxcd.paDetails = Runtime.InteropServices.Marshal.AllocCoTaskMem(mxcdUnsigned)
 				' With one channel, a single value is read or written for the whole control
@@ -359,15 +357,10 @@ Public Class modMixer
 		mxc = New MIXERCONTROL
 		mixerOpen(hMixer, 0, 0, 0, 0)
 		
-		' This is &H50030001, the same value as the class-level MIXERCONTROL_CONTROLTYPE_VOLUME
-		' built from CT_CLASS_FADER, CT_UNITS_UNSIGNED and 1.
-		Const MIXERCONTROL_CONTROLTYPE_VOLUME As Integer = 1342373889
-		
 		Dim vCurrentVol As Integer
-		' Component type 4 is MIXERLINE_COMPONENTTYPE_DST_SPEAKERS. The result is the raw device
-		' value, not the 0–100 scale of GetControlValue, and it is -1 when the speaker line is not
-		' found.
-		GetVolumeControl(hMixer, 4, MIXERCONTROL_CONTROLTYPE_VOLUME, mxc, vCurrentVol)
+		' The result is the raw device value, not the 0–100 scale of GetControlValue, and it is -1
+		' when the speaker line is not found.
+		GetVolumeControl(hMixer, MIXERLINE_COMPONENTTYPE_DST_SPEAKERS, MIXERCONTROL_CONTROLTYPE_VOLUME, mxc, vCurrentVol)
 
 		mixerClose(hMixer)
 		Return vCurrentVol
@@ -382,7 +375,7 @@ Public Class modMixer
 		
 		Dim vCurrentVol As Integer
 		' Without the speaker volume control there is nothing to set, and control ID 0 is left alone.
-		If Not GetVolumeControl(hMixer, 4,  MIXERCONTROL_CONTROLTYPE_VOLUME, mxc, vCurrentVol) Then
+		If Not GetVolumeControl(hMixer, MIXERLINE_COMPONENTTYPE_DST_SPEAKERS, MIXERCONTROL_CONTROLTYPE_VOLUME, mxc, vCurrentVol) Then
 			mixerClose(hMixer)
 			Throw New System.Exception("Cannot Set Volume")
 		End If
@@ -397,7 +390,7 @@ Public Class modMixer
 		End If
 		SetVolumeControl(hMixer, mxc, vVolume)
 
-		GetVolumeControl(hMixer, 4, MIXERCONTROL_CONTROLTYPE_VOLUME, mxc, vCurrentVol)
+		GetVolumeControl(hMixer, MIXERLINE_COMPONENTTYPE_DST_SPEAKERS, MIXERCONTROL_CONTROLTYPE_VOLUME, mxc, vCurrentVol)
 		mixerClose(hMixer)
 		
 		' The read-back is compared with the clamped value, so an out-of-range request alone does
@@ -416,7 +409,6 @@ Public Class modMixer
 		Dim hMem As Integer
 		
 		Dim BytesMC As Integer
-		Dim BytesMCUN As Integer
 		
 		Dim MixerControlDetails As MIXERCONTROLDETAILS
 		Dim MixerControlDetailsUnsigned As MIXERCONTROLDETAILS_UNSIGNED
@@ -425,7 +417,6 @@ Public Class modMixer
 		Dim hrSet As Boolean
 		
 		BytesMC = Marshal.SizeOf(GetType(MIXERCONTROLDETAILS))
-		BytesMCUN = Marshal.SizeOf(GetType(MIXERCONTROLDETAILS_UNSIGNED))
 		
 		'set up the structure to pass to mixerSetControlDetails
 		With MixerControlDetails
@@ -478,7 +469,6 @@ Public Class modMixer
 		Dim MixerControlDetailsUnsigned As MIXERCONTROLDETAILS_UNSIGNED
 		
 		Dim BytesMC As Integer
-		Dim BytesMCUN As Integer
 		Dim hMem As Integer
 		
 		Dim hr As Integer
@@ -486,7 +476,6 @@ Public Class modMixer
 		' Set up to get volume control from Mixer
 		
 		BytesMC = Marshal.SizeOf(GetType(MIXERCONTROLDETAILS))
-		BytesMCUN = Marshal.SizeOf(GetType(MIXERCONTROLDETAILS_UNSIGNED))
 		
 		'set up the structure to pass to mixerGetControlDetails
 		With MixerControlDetails
