@@ -60,9 +60,6 @@ Module Module1
     Public PublicData As Integer
 
     ''' <summary>ShowWindow's normal show, as ShellExecute takes it.</summary>
-    Public Enum SHOW_WINDOW
-        _SHOWNORMAL = 1
-    End Enum
     Public Enum ShowCommands
         SW_SHOWNORMAL = 1
     End Enum

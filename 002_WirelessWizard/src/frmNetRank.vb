@@ -394,7 +394,7 @@ Friend Class frmNetRank
         Else
             PingVal = PingL(Text1.Text, PingCmdSize, Res)
             ' An empty reply is given a non-zero status so it is handled as a lost ping.
-            If Res.Datasize = 0 Then PingVal = 11010
+            If Res.Datasize = 0 Then PingVal = System.Net.NetworkInformation.IPStatus.TimedOut
             Text3(0).Text = GetStatusCode(PingVal)
             Text3(1).Text = CStr(Res.Address)
             Text3(2).Text = Res.Roundtriptime & " ms"

@@ -55,7 +55,7 @@ Friend Class frmOptions
     End Sub
 
 	Private Sub copylbl_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles copylbl.Click
-        Pinger2012PInvoke.SafeNative.shell32.ShellExecute(Form1.DefInstance.Handle.ToInt32(), "open", "license.html", Nothing, Nothing, SHOW_WINDOW._SHOWNORMAL)
+        Pinger2012PInvoke.SafeNative.shell32.ShellExecute(Form1.DefInstance.Handle.ToInt32(), "open", "license.html", Nothing, Nothing, ShowCommands.SW_SHOWNORMAL)
 	End Sub
     Private Sub databaseChk_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles databaseChk.CheckStateChanged
 		If databaseChk.CheckState = CheckState.Checked Then
@@ -393,7 +393,7 @@ Friend Class frmOptions
 	End Sub
 
 	Private Sub lblHyperlink_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles lblHyperlink.Click
-		Pinger2012PInvoke.SafeNative.shell32.ShellExecute(Form1.DefInstance.Handle.ToInt32(), "open", "http://www.tornedex.com/providers/", Nothing, Nothing, SHOW_WINDOW._SHOWNORMAL)
+		Pinger2012PInvoke.SafeNative.shell32.ShellExecute(Form1.DefInstance.Handle.ToInt32(), "open", "http://www.tornedex.com/providers/", Nothing, Nothing, ShowCommands.SW_SHOWNORMAL)
 	End Sub
 
     Public Sub netprof_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles netprof.Click
