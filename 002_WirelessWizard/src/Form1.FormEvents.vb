@@ -18,8 +18,8 @@ Partial Friend Class Form1
     Private Sub Form1_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
 
         tray.Visible = False
-        ' Copy the items first, because adding a ToolStripItem to another strip removes it from
-        ' its old owner. Doing that while looping over DropDownItems would change the collection
+        ' Copy the items first, because each one is taken out of its old menu before it is added
+        ' to the tray menu. Doing that while looping over DropDownItems would change the collection
         ' being looped. The items end up only in the tray menu.
         Dim sourceList As New List(Of ToolStripItem)
 
@@ -28,6 +28,7 @@ Partial Friend Class Form1
         Next
 
         For Each x In sourceList
+            mojemenu.DropDownItems.Remove(x)
             Ctx_tray.Items.Add(x)
         Next
 

@@ -44,6 +44,9 @@ Public Class Form1JobsTests
     <Fact>
     Public Sub ClosingGoesToTheTrayAndTheTrayRestores()
         Dim window As Form1 = MainWindow()
+        Assert.Equal(0, window.mojemenu.DropDownItems.Count)
+        Assert.Equal(8, window.Ctx_tray.Items.Count)
+        Assert.Contains(window.emnu, window.Ctx_tray.Items.Cast(Of ToolStripItem)())
         window.Close()
         Assert.False(window.IsDisposed)
         Assert.False(window.Visible)
