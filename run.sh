@@ -18,5 +18,7 @@ export PATH="$PWD/$bin/system32:$PATH"
 # WirelessWizard.exe that inherits its output: cat ends, and run.sh with the web stand-in, the
 # display and the namespace, once the last of them has exited.
 run=(bash -c 'set -o pipefail; "$@" | cat' run mono "$bin/WirelessWizard.exe" "$@")
-if [ -z "${DISPLAY:-}" ]; then run=(xvfb-run -a -s "-screen 0 1024x768x24" "${run[@]}"); fi
+# -noreset: a display that resets when the last program leaves drops the restarted one while it
+# connects.
+if [ -z "${DISPLAY:-}" ]; then run=(xvfb-run -a -s "-screen 0 1024x768x24 -noreset" "${run[@]}"); fi
 "${run[@]}"

@@ -23,7 +23,9 @@ bin=tests/WirelessWizard.Tests/bin/Debug/net48
 cp "$packages"/xunit.runner.console/2.9.3/tools/net48/* "$bin/"
 export PATH="$PWD/$bin/system32:$PATH"
 run=(mono "$bin/xunit.console.exe" "$bin/WirelessWizard.Tests.exe" -parallel none -noshadow -xml /tmp/wirelesswizard-tests.xml)
-if [ -z "${DISPLAY:-}" ]; then run=(xvfb-run -a -s "-screen 0 1024x768x24" "${run[@]}"); fi
+# -noreset: a display that resets when its last client (a child program) leaves drops a client
+# that is still connecting, and every window test after it fails with "Could not open display".
+if [ -z "${DISPLAY:-}" ]; then run=(xvfb-run -a -s "-screen 0 1024x768x24 -noreset" "${run[@]}"); fi
 status=0
 "${run[@]}" || status=$?
 # The closing line CI reads.
